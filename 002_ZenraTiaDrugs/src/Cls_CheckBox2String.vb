@@ -1,0 +1,67 @@
+Imports System.Windows
+Public Class Cls_CheckBox2String
+    ''' <summary>
+    ''' Only controls of exact type CheckBox count, in Controls order: "1" if checked, else "0". A
+    ''' panel without checkboxes gives "".
+    ''' </summary>
+    Public Function GetCheckBoxString(ByRef Contanor As Forms.Panel) As String
+
+        Dim chkbx As New Forms.CheckBox
+        Dim str As String = ""
+        Dim i As Integer
+
+        For i = 0 To Contanor.Controls.Count - 1
+
+            If Contanor.Controls(i).GetType = GetType(CheckBox) Then
+
+                chkbx = Contanor.Controls(i)
+                str = str.Trim + IIf(chkbx.Checked = True, "1", "0")
+
+            End If
+        Next
+        Return str
+    End Function
+    Public Sub SetCheckedWithStr(ByRef Contanor As Forms.Panel, ByVal StrChecked As String)
+
+        ' Strings under 20 characters leave every checkbox unchanged.
+        If StrChecked.Length < 20 Then
+            Exit Sub
+
+        End If
+        Dim chkbx As New Forms.CheckBox
+        Dim i As Integer, j As Integer = 0
+
+        For i = 0 To Contanor.Controls.Count - 1
+
+            If Contanor.Controls(i).GetType = GetType(CheckBox) Then
+
+                chkbx = Contanor.Controls(i)
+                ' j counts checkboxes only, so positions match GetCheckBoxString. A space reads as
+                ' unchecked.
+                chkbx.Checked = IIf(Mid(StrChecked, j + 1, 1) = " ", 0, Mid(StrChecked, j + 1, 1))
+                j += 1
+
+            End If
+        Next
+    End Sub
+    ''' <summary>
+    ''' Like SetCheckedWithStr, without the minimum length check.
+    ''' </summary>
+    Public Sub SetCheckedWithStrForChart(ByRef Contanor As Forms.Panel, ByVal StrChecked As String)
+
+        Dim chkbx As New Forms.CheckBox
+        Dim i As Integer, j As Integer = 0
+
+        For i = 0 To Contanor.Controls.Count - 1
+
+            If Contanor.Controls(i).GetType = GetType(CheckBox) Then
+
+                chkbx = Contanor.Controls(i)
+                chkbx.Checked = IIf(Mid(StrChecked, j + 1, 1) = " ", 0, Mid(StrChecked, j + 1, 1))
+                j += 1
+
+            End If
+        Next
+    End Sub
+
+End Class

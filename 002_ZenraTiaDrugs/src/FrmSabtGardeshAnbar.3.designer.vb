@@ -1,0 +1,4 @@
+Partial Class FrmSabtGardeshAnbar
+    Inherits System.Windows.Forms.Form
+
+End Class
