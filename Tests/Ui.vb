@@ -1,0 +1,13 @@
+''' <summary>
+''' Finding controls by name on a form, as a user would see them, and pressing keys on it.
+''' </summary>
+Public Module Ui
+    Public Function Ctl(Of T As Control)(parent As Control, name As String) As T
+        Return CType(parent.Controls.Find(name, True).First(), T)
+    End Function
+
+    ''' <summary>Raises the form's KeyDown as a key press would.</summary>
+    Public Sub Press(frm As Form, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(key)})
+    End Sub
+End Module
