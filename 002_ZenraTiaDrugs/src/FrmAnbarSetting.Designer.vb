@@ -62,7 +62,7 @@ Partial Class FrmAnbarSetting
         Me.TorlaliaToolbar1.Size = New System.Drawing.Size(723, 48)
         Me.TorlaliaToolbar1.TabIndex = 0
         Me.TorlaliaToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Farsi
-        Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Show
+        Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         '
         'TorlaliaLabel1
         '

@@ -27,7 +27,7 @@ Public Class FrmAnbarSetting
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
-        TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Show
+        TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnEdit_Click() Handles TorlaliaToolbar1.BtnEdit_Click
@@ -40,7 +40,7 @@ Public Class FrmAnbarSetting
             ' turns "12abc" into 12 and "" into 0. The booleans are written as "True" or "False",
             ' which CBool reads back on load.
             BdalObj.RunUpdateQuery(" Update TblAnbarSettings Set AnbarName='" & Replace(txtAnbarName.Text, "'", "''") & "',AnbarTel='" & Replace(txtAnbarTel.Text, "'", "''") & "',AnbarMobile='" & Replace(txtAnbarMobile.Text, "'", "''") & "',AnbarFax='" & Replace(txtAnbarFax.Text, "'", "''") & "',AnbarAddress='" & Replace(txtAnbarAddress.Text, "'", "''") & "',PercentAddForSale=" & Val(txtPercent.Text) & ",WithOutPrice='" & ChkWithoutPrice.Checked & "',DontShowCodeAmval='" & ChkDontShowCodeAmval.Checked & "',DontShowCntOnUnit='" & ChkDontShowCntOnUnit.Checked & "',PrintCodeAndNameInAnbar='" & ChkPrintCodeAndNameInAnbar.Checked & "',AvgPrice='" & RbAvgPrice.Checked & "', LastPrice='" & RbLastPrice.Checked & "'")
-            TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Show
+            TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
             ' The form closes only after a successful update; on failure it stays open in Edit
             ' mode.
             Me.Close()

@@ -66,8 +66,8 @@ Partial Class FrmCustomers
         Me.TorlaliaToolbar1.Navigator_Visible = False
         Me.TorlaliaToolbar1.Size = New System.Drawing.Size(952, 47)
         Me.TorlaliaToolbar1.TabIndex = 0
-        Me.TorlaliaToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.FA
-        Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.isNavigate
+        Me.TorlaliaToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Farsi
+        Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         '
         'Panel2
         '

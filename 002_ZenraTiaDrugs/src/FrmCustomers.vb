@@ -15,11 +15,11 @@ Public Class FrmCustomers
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
-        TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.isNavigate
+        TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnEdit_Click() Handles TorlaliaToolbar1.BtnEdit_Click
-        TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.IsEdit
+        TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Edit
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnOK_Click() Handles TorlaliaToolbar1.BtnOK_Click
@@ -30,7 +30,7 @@ Public Class FrmCustomers
             Dim CommandBuilder As New SqlCommandBuilder(TaCustomers)
             CommandBuilder.DataAdapter.Update(DtCustomers)
             ' Skipped when Update throws, leaving edit mode and the unsaved rows in place.
-            TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.isNavigate
+            TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
 
         Catch ex As Exception
             MsgBox(ex.Message)

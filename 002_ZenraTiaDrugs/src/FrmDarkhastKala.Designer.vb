@@ -377,7 +377,7 @@ Partial Class FrmDarkhastKala
         Me.AliToolbar1.Size = New System.Drawing.Size(876, 39)
         Me.AliToolbar1.TabIndex = 1
         Me.AliToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Arabic
-        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.View
+        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         '
         'Panel2
         '

@@ -110,7 +110,7 @@ Public Class FrmDarkhastKala
     End Sub
 
     Private Sub AliToolbar1_BtnAdd_Click() Handles AliToolbar1.BtnAdd_Click
-        AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.AddNew
+        AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Add
         BindDarkhast.AddNew()
         ' With id 0, TextChanged finds no header, clears the header fields and loads an empty
         ' detail grid.
@@ -123,7 +123,7 @@ Public Class FrmDarkhastKala
 
     Private Sub AliToolbar1_BtnCancel_Click() Handles AliToolbar1.BtnCancel_Click
         BindDarkhast.CancelEdit()
-        AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.View
+        AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
     End Sub
 
     Private Sub AliToolbar1_BtnDel_Click() Handles AliToolbar1.BtnDel_Click
@@ -135,13 +135,13 @@ Public Class FrmDarkhastKala
         DtAllDarkhast.DefaultView.Delete(BindDarkhast.Position)
     End Sub
     Private Sub AliToolbar1_BtnEdit_Click() Handles AliToolbar1.BtnEdit_Click
-        AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.ModifyMode
+        AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Edit
     End Sub
     Private Sub AliToolbar1_BtnOK_Click() Handles AliToolbar1.BtnOK_Click
         Dim NewRow As DataRow
         Dim UpCmd As SqlCommandBuilder
         Try
-            If AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.AddNew Then
+            If AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Add Then
                 ' The blank row made by AddNew is dropped; a row carrying the stored id is added
                 ' below instead.
                 BindDarkhast.CancelEdit()
@@ -151,7 +151,7 @@ Public Class FrmDarkhastKala
                              " ([Datedarkhast],[TimeSabt],[UserId],[UserIDTaeed],[DateTaeed],[TimeTaeed],[AnbarId])     VALUES" & _
                                 " ( '" & txtDatedarkhast.Text & "','" & New ClsTools().GetNowTime & "'," & Val(CmbUserId.SelectedValue) & ",0,'',''," & Val(CmbAnbarId.SelectedValue) & ")")
 
-                AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.ModifyMode
+                AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Edit
                 Bdal.DMax("TblAnbarDarkhastHeader", "DarkhastID", txtDarkhastId.Text, 0, "")
                 NewRow = DtAllDarkhast.NewRow()
                 NewRow.Item("DarkhastId") = Val(txtDarkhastId.Text)
@@ -162,7 +162,7 @@ Public Class FrmDarkhastKala
                 ' Detail rows, both typed and auto-filled, reach the database only here or on
                 ' approval.
                 UpCmd.DataAdapter.Update(DtDgv)
-                AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.View
+                AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
             End If
 
         Catch ex As Exception
@@ -170,7 +170,7 @@ Public Class FrmDarkhastKala
         End Try
     End Sub
 
-    Private Sub AliToolbar1_BtnPrint_Click() Handles AliToolbar1.BtnPrint_Click
+    Private Sub AliToolbar1_BtnPrint_Click() Handles AliToolbar1.BtnPrinting_Click
         ' UserIDTaeed 0 means the request is not approved, and printing is refused until it is.
         If Val(CmbUserIDTaeed.SelectedValue) = 0 Then
             Msg.Show("تا زمانی که درخواستی تایید نشود؛ امکان پرینت ندارد", Msg.MsgType.OK, "سامانه انبار نمونه", Msg.MsgPicture.Information, True)
@@ -217,7 +217,7 @@ Public Class FrmDarkhastKala
     ''' The storeroom is editable only while adding, because saving the header fixes it.
     ''' </summary>
     Private Sub AliToolbar1_ModeChanged(ByVal Tmode As BaseComponent.TorlaliaToolbar.Mode) Handles AliToolbar1.ModeChanged
-        If Tmode = TorlaliaToolbar.Mode.AddNew Then
+        If Tmode = TorlaliaToolbar.Mode.Add Then
             BtnSaveHeader.Visible = True
             CmbAnbarId.IsReadOnly = False
         Else
@@ -237,7 +237,7 @@ Public Class FrmDarkhastKala
                    " ([Datedarkhast],[TimeSabt],[UserId],[UserIDTaeed],[DateTaeed],[TimeTaeed],[AnbarId])     VALUES" & _
                       " ( '" & txtDatedarkhast.Text & "','" & New ClsTools().GetNowTime & "'," & Val(CmbUserId.SelectedValue) & ",0,'',''," & Val(CmbAnbarId.SelectedValue) & ")")
             BindDarkhast.CancelEdit()
-            AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.ModifyMode
+            AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Edit
             Bdal.DMax("TblAnbarDarkhastHeader", "DarkhastID", txtDarkhastId.Text, 0, "")
             ' The lines below read txtDarkhastId.Text as the id of the new header.
             NewRow = DtAllDarkhast.NewRow()

@@ -92,7 +92,7 @@ Partial Class FrmKala
     Me.TorlaliaToolbar1.Size = New System.Drawing.Size(1008, 42)
     Me.TorlaliaToolbar1.TabIndex = 3
     Me.TorlaliaToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Farsi
-    Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.underview
+    Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
     '
     'DgvKala
     '

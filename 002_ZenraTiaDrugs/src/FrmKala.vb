@@ -61,7 +61,7 @@ Public Class FrmKala
   End Sub
 
   Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
-    TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.underview
+    TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
   End Sub
 
   Private Sub TorlaliaToolbar1_BtnEdit_Click() Handles TorlaliaToolbar1.BtnEdit_Click
@@ -75,7 +75,7 @@ Public Class FrmKala
       ' adapter exists.
       Dim Cmb As New SqlClient.SqlCommandBuilder(TaKala)
       Cmb.DataAdapter.Update(DtKala)
-      TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.underview
+      TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
     Catch ex As Exception
       MsgBox(ex.Message)
     End Try
@@ -108,7 +108,7 @@ Public Class FrmKala
     txtAlarmTedad.Text = ""
   End Sub
   Private Sub TorlaliaToolbar1_BtnAdd_Click() Handles TorlaliaToolbar1.BtnAdd_Click
-    TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.AddRecord
+    TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Add
     txtKalaId.Text = GetMaxKalaId()
     txtKalaId.Select()
   End Sub

@@ -46,7 +46,7 @@ Partial Class FrmPartAnbar
         Me.TorlaliaToolbar1.Size = New System.Drawing.Size(707, 48)
         Me.TorlaliaToolbar1.TabIndex = 0
         Me.TorlaliaToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Farsi
-        Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.View
+        Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         '
         'DgvPartAnbar
         '

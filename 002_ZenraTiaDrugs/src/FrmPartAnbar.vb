@@ -19,7 +19,7 @@ Public Class FrmPartAnbar
             Dim CB As New SqlCommandBuilder(TaPartAnbar)
             CB.DataAdapter.Update(DtPartAnbar)
             ' Reached only after a successful save, so a failed save keeps edit mode for retrying.
-            TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.View
+            TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         Catch ex As Exception
             Msg.Show(ex.Message, BaseComponent.Msg.MsgType.information, "شرکت نمونه", BaseComponent.Msg.MsgPicture.Information, True)
         End Try

@@ -652,8 +652,8 @@ Partial Class FrmSabtGardeshAnbar
         Me.TorlaliaToolbar1.Navigator_Visible = True
         Me.TorlaliaToolbar1.Size = New System.Drawing.Size(984, 45)
         Me.TorlaliaToolbar1.TabIndex = 4
-        Me.TorlaliaToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Persian
-        Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.FreeEdit
+        Me.TorlaliaToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Farsi
+        Me.TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Non
         '
         'PanelDetailSum
         '

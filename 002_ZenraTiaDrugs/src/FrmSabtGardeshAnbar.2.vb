@@ -34,7 +34,7 @@ Partial Public Class FrmSabtGardeshAnbar
         ' This discards pending edits to the current header row only. Detail rows in
         ' DtGardeshDetails are left as they are.
         TblAnbarGardeshHeaderBindingSource.CancelEdit()
-        TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.View
+        TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
         DgvDetails.ReadOnly = True
         PanelSabt.Enabled = True
         DgvDetails.Enabled = True
@@ -66,7 +66,7 @@ Partial Public Class FrmSabtGardeshAnbar
 
     Private Sub TorlaliaToolbar1_BtnOK_Click() Handles TorlaliaToolbar1.BtnOK_Click
         Try
-            If TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Addnew Then
+            If TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Add Then
                 ' The destination store is required only for issues, and only when more than one
                 ' store exists. These checks run only when adding; edits skip them.
                 If Val(CmbAnbarIdDestination.SelectedValue) = 0 And GardeshType = GardeshType_.KhoroojKala _
@@ -137,8 +137,8 @@ Partial Public Class FrmSabtGardeshAnbar
             FillGardesh()
             ' Edit returns to the saved row, and add moves to the last row.
             If TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Edit Then TblAnbarGardeshHeaderBindingSource.Position = position
-            If TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Addnew Then TblAnbarGardeshHeaderBindingSource.MoveLast()
-            TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.View
+            If TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Add Then TblAnbarGardeshHeaderBindingSource.MoveLast()
+            TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
             DgvDetails.ReadOnly = True
             PanelSabt.Enabled = False
             DgvDetails.Enabled = False
@@ -203,7 +203,7 @@ Partial Public Class FrmSabtGardeshAnbar
     ''' The checks here repeat those in BtnOK, so change both together.
     ''' </summary>
     Private Sub BtnSaveHeader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveHeader.Click
-        If TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Addnew Then
+        If TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Add Then
             If Val(CmbAnbarIdDestination.SelectedValue) = 0 And GardeshType = GardeshType_.KhoroojKala _
                 And Not OnlyOneAnbar Then
                 Msg.Show("وارد کردن انبار الزامی است", Msg.MsgType.Information, "انبارداری نمونه")
@@ -244,7 +244,7 @@ Partial Public Class FrmSabtGardeshAnbar
     ''' The Save Header button is shown only in add mode.
     ''' </summary>
     Private Sub TorlaliaToolbar1_ModeChanged(ByVal Tmode As TorlaliaToolbar.Mode) Handles TorlaliaToolbar1.ModeChanged
-        If Tmode = TorlaliaToolbar.Mode.Addnew Then
+        If Tmode = TorlaliaToolbar.Mode.Add Then
             BtnSaveHeader.Visible = True
         Else
             BtnSaveHeader.Visible = False

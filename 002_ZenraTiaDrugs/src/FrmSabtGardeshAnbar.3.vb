@@ -196,7 +196,7 @@ Partial Public Class FrmSabtGardeshAnbar
     End Sub
 
 
-    Private Sub TorlaliaToolbar1_BtnPrint_Click() Handles TorlaliaToolbar1.BtnPrint_Click
+    Private Sub TorlaliaToolbar1_BtnPrint_Click() Handles TorlaliaToolbar1.BtnPrinting_Click
         PanelPrint.Visible = Not PanelPrint.Visible
     End Sub
 

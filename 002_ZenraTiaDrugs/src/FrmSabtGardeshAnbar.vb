@@ -261,7 +261,7 @@ Partial Public Class FrmSabtGardeshAnbar
         ' For incoming vouchers focus goes to the voucher number. For outgoing vouchers it goes to
         ' the destination warehouse.
         If GardeshType = GardeshType_.VoroodKala Then txtFactorNo.Select() Else : CmbAnbarIdDestination.Select()
-        TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.AddMode
+        TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Add
         ' The header panel and line grid stay disabled while the toolbar is in add mode.
         PanelSabt.Enabled = False
         DgvDetails.Enabled = False

@@ -350,8 +350,8 @@ Partial Class FrmSrvDrugs
         Me.AliToolbar1.Navigator_Visible = True
         Me.AliToolbar1.Size = New System.Drawing.Size(1012, 42)
         Me.AliToolbar1.TabIndex = 14
-        Me.AliToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Persian
-        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Navigation
+        Me.AliToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Farsi
+        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         '
         'Label54
         '

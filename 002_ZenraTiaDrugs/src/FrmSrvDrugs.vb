@@ -323,7 +323,7 @@ Public Class FrmSrvDrugs
     ''' searching and moving between rows always stay available.
     ''' </summary>
     Private Sub AliToolbar1_ModeChanged(ByVal Tmode As BaseComponent.TorlaliaToolbar.Mode) Handles AliToolbar1.ModeChanged
-        If Not AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Navigation Then
+        If Not AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move Then
             ClsNested.EnabledControl(Me, False)
 
             DGVServices.Enabled = True
@@ -346,7 +346,7 @@ Public Class FrmSrvDrugs
     Private Sub tbZaribeK_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub AliToolbar1_BtnPrint_Click() Handles AliToolbar1.BtnPrint_Click
+    Private Sub AliToolbar1_BtnPrint_Click() Handles AliToolbar1.BtnPrinting_Click
         Dim DtPrint As DataTable
         Dim SqlDA As New SqlClient.SqlDataAdapter("SELECT     TblServices.SrvID,TblServices.SrvName, TblSection.SecName" & _
                       "   FROM         TblSection RIGHT OUTER JOIN" & _

@@ -342,8 +342,8 @@ Partial Class FrmUsers
         Me.AliToolbar1.Navigator_Visible = True
         Me.AliToolbar1.Size = New System.Drawing.Size(922, 40)
         Me.AliToolbar1.TabIndex = 1
-        Me.AliToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Fa
-        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.General
+        Me.AliToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Farsi
+        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         '
         'TblUsersTA
         '

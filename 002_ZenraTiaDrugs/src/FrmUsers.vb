@@ -23,13 +23,13 @@ Public Class FrmUsers
         M = cmd.ExecuteScalar
         txtUserID.Text = M + 1
         Me.txtName.Select()
-        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.ADDNEWRECORD
+        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Add
     End Sub
 
     Private Sub AliToolbar1_BtnCancel_Click() Handles AliToolbar1.BtnCancel_Click
         Me.TblUsersBindingSource.CancelEdit()
         Me.txtName.Select()
-        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.GENERAL
+        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
     End Sub
 
     Private Sub AliToolbar1_BtnDel_Click() Handles AliToolbar1.BtnDel_Click
@@ -43,14 +43,14 @@ Public Class FrmUsers
     End Sub
 
     Private Sub AliToolbar1_BtnEdit_Click() Handles AliToolbar1.BtnEdit_Click
-        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.EDITRECORD
+        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Edit
     End Sub
 
     Private Sub AliToolbar1_BtnOK_Click() Handles AliToolbar1.BtnOK_Click
         Try
             txtUsPerm.Text = ClsChekBox.GetCheckBoxString(PanelPerm)
             Dim Pos As Integer = Me.TblUsersBindingSource.Position
-            If Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.ADDNEWRECORD Then
+            If Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Add Then
                 Dim cmd As New SqlClient.SqlCommand("Insert Into TblUsers (UserID,UserName,PassWord,Usperm,Manager,Name) Values (" & Val(txtUserID.Text) & ",@UserName,@PassWord,@UsPerm,@Manager,@Name)", con)
                 cmd.Parameters.AddWithValue("@UserName", txtUserName.Text)
                 cmd.Parameters.AddWithValue("@PassWord", txtPassWord.Text)
@@ -69,7 +69,7 @@ Public Class FrmUsers
                 OpenConnection()
                 cmd.ExecuteNonQuery()
             End If
-            Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.GENERAL
+            Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
             Me.TblUsersTA.Fill(Me.Ds_Users.TblUsers)
             Me.TblUsersBindingSource.Position = Pos
         Catch ex As Exception

@@ -169,8 +169,8 @@ Partial Class frmBaseInformation
         Me.AliToolbar1.Navigator_Visible = False
         Me.AliToolbar1.Size = New System.Drawing.Size(726, 46)
         Me.AliToolbar1.TabIndex = 7
-        Me.AliToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Persian
-        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.BrowseMode
+        Me.AliToolbar1.ToolbarLanguage = BaseComponent.TorlaliaToolbar.ToolbarLan.Farsi
+        Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         '
         'PanelControl1
         '

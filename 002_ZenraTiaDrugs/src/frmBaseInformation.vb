@@ -31,7 +31,7 @@ Partial Public Class frmBaseInformation
 
     Private Sub AliToolbar1_BtnAdd_Click1() Handles AliToolbar1.BtnAdd_Click
         TblInfoBasicBind.AddNew()
-        AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.AddMode
+        AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Add
         tbNewDesc.Select()
 
         ' The new entry's Id is one above the current maximum in tblAnbarinfoBasic. Insert in
@@ -43,7 +43,7 @@ Partial Public Class frmBaseInformation
  
     Private Sub AliToolbar1_BtnCancel_Click1() Handles AliToolbar1.BtnCancel_Click
         TblInfoBasicBind.CancelEdit()
-        AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.BrowseMode
+        AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
     End Sub
 
     Private Sub AliToolbar1_BtnDel_Click1() Handles AliToolbar1.BtnDel_Click
@@ -56,7 +56,7 @@ Partial Public Class frmBaseInformation
 
     Private Sub AliToolbar1_BtnEdit_Click1() Handles AliToolbar1.BtnEdit_Click
         If TblInfoBasicBind.Count > 0 Then
-            AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.EditMode
+            AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Edit
             tbNewDesc.Select()
         End If
     End Sub
@@ -71,12 +71,12 @@ Partial Public Class frmBaseInformation
                 Exit Sub
             End If
 
-            If AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.AddMode Then
+            If AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Add Then
                 TblInfoBasicTA.Insert(CShort(_MaxId), CByte(lstType.SelectedValue), tbNewDesc.Text)
             Else
                 TblInfoBasicTA.Update(tbNewDesc.Text, CShort(lstInfo.SelectedValue), CByte(lstType.SelectedValue))
             End If
-            AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.BrowseMode
+            AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
             ' Insert and Update write straight to the database, so the list is refilled to show
             ' the saved rows.
             TblInfoBasicTA.FillBy(Me.DS_BasicInfo.TblAnbarInfoBasic, CByte(lstType.SelectedValue))
