@@ -119,7 +119,7 @@ Public Class FrmAnbarMain
         UserForm.Dispose()
     End Sub
     Private Sub BtnAnbarDef_Click(sender As Object, e As EventArgs) Handles BtnAnbarDef.Click
-        Dim AnbarForm As New FrmAnbar()
+        Dim AnbarForm As New FrmKala()
         AnbarForm.ShowDialog()
         AnbarForm.Dispose()
     End Sub

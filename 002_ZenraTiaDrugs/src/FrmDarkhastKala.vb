@@ -149,7 +149,7 @@ Public Class FrmDarkhastKala
                 ' approved.
                 Bdal.RunInsertQuery(" INSERT INTO [dbo].[TblAnbarDarkhastHeader] " & _
                              " ([Datedarkhast],[TimeSabt],[UserId],[UserIDTaeed],[DateTaeed],[TimeTaeed],[AnbarId])     VALUES" & _
-                                " ( '" & txtDatedarkhast.Text & "','" & New ClsTools().GetNowTime & "'," & Val(CmbUserId.SelectedValue) & ",0,'',''," & Val(CmbAnbarId.SelectedValue) & ")")
+                                " ( '" & txtDatedarkhast.Text & "','" & GetNowTime() & "'," & Val(CmbUserId.SelectedValue) & ",0,'',''," & Val(CmbAnbarId.SelectedValue) & ")")
 
                 AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Edit
                 Bdal.DMax("TblAnbarDarkhastHeader", "DarkhastID", txtDarkhastId.Text, 0, "")
@@ -235,7 +235,7 @@ Public Class FrmDarkhastKala
         Try
             Bdal.RunInsertQuery(" INSERT INTO [dbo].[TblAnbarDarkhastHeader] " & _
                    " ([Datedarkhast],[TimeSabt],[UserId],[UserIDTaeed],[DateTaeed],[TimeTaeed],[AnbarId])     VALUES" & _
-                      " ( '" & txtDatedarkhast.Text & "','" & New ClsTools().GetNowTime & "'," & Val(CmbUserId.SelectedValue) & ",0,'',''," & Val(CmbAnbarId.SelectedValue) & ")")
+                      " ( '" & txtDatedarkhast.Text & "','" & GetNowTime() & "'," & Val(CmbUserId.SelectedValue) & ",0,'',''," & Val(CmbAnbarId.SelectedValue) & ")")
             BindDarkhast.CancelEdit()
             AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Edit
             Bdal.DMax("TblAnbarDarkhastHeader", "DarkhastID", txtDarkhastId.Text, 0, "")
@@ -369,10 +369,10 @@ Public Class FrmDarkhastKala
     Private Sub BtnTaeed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTaeed.Click
         ' Stamps the current user, date and time as approver, then saves the grid so approved
         ' quantities edited there are stored.
-        Bdal.RunUpdateQuery("Update TblAnbarDarkhastHeader Set UserIDTaeed=" & My.Settings.ActiveUserID & ",DateTaeed='" & My.Settings.DateNow & "', TimeTaeed='" & New ClsTools().GetNowTime & "' Where DarkhastId=" & Val(txtDarkhastId.Text))
+        Bdal.RunUpdateQuery("Update TblAnbarDarkhastHeader Set UserIDTaeed=" & My.Settings.ActiveUserID & ",DateTaeed='" & My.Settings.DateNow & "', TimeTaeed='" & GetNowTime() & "' Where DarkhastId=" & Val(txtDarkhastId.Text))
         CmbUserIDTaeed.SelectedValue = My.Settings.ActiveUserID
         txtDateTaeed.Text = My.Settings.DateNow
-        txtTimeTaeed.Text = New ClsTools().GetNowTime
+        txtTimeTaeed.Text = GetNowTime()
         Dim UpCmd As SqlCommandBuilder
         UpCmd = New SqlCommandBuilder(TaDgv)
         UpCmd.DataAdapter.Update(DtDgv)

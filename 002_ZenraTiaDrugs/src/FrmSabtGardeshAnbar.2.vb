@@ -94,7 +94,7 @@ Partial Public Class FrmSabtGardeshAnbar
                                                                             IIf(GardeshType = GardeshType_.KhoroojKala, Val(CmbAnbarIdDestination.SelectedValue), AnbarMarkaziID), _
                                                                             Val(CmbPartAnbar.SelectedValue), 0, txtFactorNo.Text, _
                                                                             txtFactorDate.Text, Val(CmbCustomer.SelectedValue), GardeshType, _
-                                                                            ChkIsMarjooee.Checked, My.Settings.DateNow, New ClsTools().GetNowTime, _
+                                                                            ChkIsMarjooee.Checked, My.Settings.DateNow, GetNowTime(), _
                                                                             My.Settings.ActiveUserID, Val(txtTakhfif.Text), Val(txtMarjooee.Text), _
                                                                             Val(txtMaliat.Text), Val(txtFactorSum.Text), txtComments.Text.Trim, _
                                                                               False) = 0 Then
@@ -108,7 +108,7 @@ Partial Public Class FrmSabtGardeshAnbar
                                                                             IIf(GardeshType = GardeshType_.KhoroojKala, Val(CmbAnbarIdDestination.SelectedValue), AnbarMarkaziID), _
                                                                             Val(CmbPartAnbar.SelectedValue), txtFactorNo.Text, _
                                                                             txtFactorDate.Text, Val(CmbCustomer.SelectedValue), _
-                                                                            My.Settings.DateNow, New ClsTools().GetNowTime, _
+                                                                            My.Settings.DateNow, GetNowTime(), _
                                                                             ChkIsMarjooee.Checked, My.Settings.ActiveUserID, Val(txtTakhfif.Text), Val(txtMarjooee.Text), _
                                                                             Val(txtMaliat.Text), Val(txtFactorSum.Text), txtComments.Text.Trim, _
                                                                                 False) Then
@@ -225,7 +225,7 @@ Partial Public Class FrmSabtGardeshAnbar
                                                                         IIf(GardeshType = GardeshType_.KhoroojKala, Val(CmbAnbarIdDestination.SelectedValue), AnbarMarkaziID), _
                                                                         Val(CmbPartAnbar.SelectedValue), 0, txtFactorNo.Text, _
                                                                         txtFactorDate.Text, Val(CmbCustomer.SelectedValue), GardeshType, _
-                                                                        ChkIsMarjooee.Checked, My.Settings.DateNow, New ClsTools().GetNowTime, _
+                                                                        ChkIsMarjooee.Checked, My.Settings.DateNow, GetNowTime(), _
                                                                         My.Settings.ActiveUserID, Val(txtTakhfif.Text), Val(txtMarjooee.Text), _
                                                                         Val(txtMaliat.Text), Val(txtFactorSum.Text), txtComments.Text.Trim, _
                                                                           False) = 0 Then
