@@ -1,8 +1,6 @@
 Partial Public Class FrmSabtGardeshAnbar
     Inherits System.Windows.Forms.Form
 
-    Public Property GardeshType() As GardeshType_
-
 
     ''' <summary>
     ''' Both print buttons share this handler; the choice below compares the sender's Name, so

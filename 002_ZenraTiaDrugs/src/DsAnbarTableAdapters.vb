@@ -1,0 +1,36 @@
+Namespace DsAnbarTableAdapters
+
+    ''' <summary>
+    ''' Fills DsAnbar's TblAnbarGardeshHeader with the vouchers of one GardeshType, in SanadID order.
+    ''' </summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"), Global.System.ComponentModel.ToolboxItem(True)>
+    Public Class TblAnbarGardeshHeaderTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Private ReadOnly _adapter As New SqlDataAdapter(New SqlCommand(
+            "Select SanadID, CustomerID, FactorDate From TblAnbarGardeshHeader Where GardeshType=@GardeshType Order By SanadID"))
+
+        ''' <summary>
+        ''' The connection to read from; the program's connection string when none was set.
+        ''' </summary>
+        Friend Property Connection() As SqlConnection
+            Get
+                If _adapter.SelectCommand.Connection Is Nothing Then _adapter.SelectCommand.Connection = New SqlConnection(My.Settings.DandanpezeshkiConnectionString)
+                Return _adapter.SelectCommand.Connection
+            End Get
+            Set(ByVal value As SqlConnection)
+                _adapter.SelectCommand.Connection = value
+            End Set
+        End Property
+
+        Public Property ClearBeforeFill() As Boolean = True
+
+        Public Overridable Function Fill(ByVal dataTable As DsAnbar.TblAnbarGardeshHeaderDataTable, ByVal GardeshType As Integer) As Integer
+            _adapter.SelectCommand.Connection = Connection
+            _adapter.SelectCommand.Parameters.Clear()
+            _adapter.SelectCommand.Parameters.AddWithValue("@GardeshType", GardeshType)
+            If ClearBeforeFill Then dataTable.Clear()
+            Return _adapter.Fill(dataTable)
+        End Function
+    End Class
+End Namespace
