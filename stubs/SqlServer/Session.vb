@@ -185,7 +185,7 @@ Public Class Session
                 End Using
                 c.Position = 0
             Case "FETCH"
-                Dink(t)
+                Fetch(t)
             Case "CLOSE"
                 Cursors(t(1).Text).Rows = Nothing
             Case "DEALLOCATE"
@@ -196,7 +196,7 @@ Public Class Session
     End Sub
 
     ''' <summary>FETCH [NEXT] [FROM] cursor INTO @a, @b: the next row into the variables; @@FETCH_STATUS 0, or -1 past the last row.</summary>
-    Private Sub Dink(t As List(Of Token))
+    Private Sub Fetch(t As List(Of Token))
         Dim into = t.FindIndex(Function(x) x.IsWord("INTO"))
         Dim c = Cursors(t(into - 1).Text)
         Dim found = c.Position < c.Rows.Count
@@ -232,7 +232,10 @@ Public Class Session
     ''' </summary>
     Private Shared Function SqliteValue(v As Object) As Object
         If TypeOf v Is String AndAlso SqlTranslator.BitValue(v) IsNot Nothing Then Return SqlTranslator.BitValue(v)
-        If TypeOf v Is Decimal Then Return If(v = Decimal.Truncate(v) AndAlso Math.Abs(v) < Long.MaxValue, CLng(v), CDbl(v))
+        If TypeOf v Is Decimal Then
+            Dim d = CDec(v)
+            Return If(d = Decimal.Truncate(d) AndAlso Math.Abs(d) < Long.MaxValue, CLng(d), CDbl(d))
+        End If
         Return v
     End Function
 
@@ -292,8 +295,8 @@ Public Class Session
                 Dim constraint = If(named.Success, named.Groups(1).Value, If(kind = "UNIQUE KEY", "UQ_", "PK_") & table)
                 Return New ServerError(2627, 14, $"Violation of {kind} constraint '{constraint}'. Cannot insert duplicate key in object 'dbo.{table}'.")
             Case 1299 ' SQLITE_CONSTRAINT_NOTNULL
-                Dim db = Path.GetFileNameWithoutExtension(Db.DataSource)
-                Return New ServerError(515, 16, $"Cannot insert the value NULL into column '{m.Groups(2).Value}', table '{db}.dbo.{table}'; column does not allow nulls. {Current.Tokens(0).Text.ToUpperInvariant()} fails.")
+                Dim dbName = Path.GetFileNameWithoutExtension(Db.DataSource)
+                Return New ServerError(515, 16, $"Cannot insert the value NULL into column '{m.Groups(2).Value}', table '{dbName}.dbo.{table}'; column does not allow nulls. {Current.Tokens(0).Text.ToUpperInvariant()} fails.")
         End Select
         Return New ServerError(50000, 16, ex.Message)
     End Function
