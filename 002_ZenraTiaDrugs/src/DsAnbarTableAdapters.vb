@@ -25,12 +25,19 @@ Namespace DsAnbarTableAdapters
 
         Public Property ClearBeforeFill() As Boolean = True
 
+        ''' <summary>
+        ''' Reads the rows first and adds them once the reader is closed: the table's events move the
+        ''' form's bindings, whose handlers query the same connection.
+        ''' </summary>
         Public Overridable Function Fill(ByVal dataTable As DsAnbar.TblAnbarGardeshHeaderDataTable, ByVal GardeshType As Integer) As Integer
+            Dim Rows As New DataTable
             _adapter.SelectCommand.Connection = Connection
             _adapter.SelectCommand.Parameters.Clear()
             _adapter.SelectCommand.Parameters.AddWithValue("@GardeshType", GardeshType)
+            _adapter.Fill(Rows)
             If ClearBeforeFill Then dataTable.Clear()
-            Return _adapter.Fill(dataTable)
+            dataTable.Merge(Rows)
+            Return Rows.Rows.Count
         End Function
     End Class
 End Namespace

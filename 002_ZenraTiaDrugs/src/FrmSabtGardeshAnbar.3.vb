@@ -84,9 +84,9 @@ Partial Public Class FrmSabtGardeshAnbar
         ' Any line already holding this drug is removed, so each drug appears once and the new
         ' line replaces the old one.
         Dim Flag As Boolean = False
-        For Each dg As DataGridViewRow In DgvDetails.Rows
+        For Each dg As DataGridViewRow In DgvDetails.Rows.Cast(Of DataGridViewRow).ToList()
             If Val(dg.Cells("KalaId").Value) = Val(CmbKala.SelectedValue) Then
-                DgvDetails.Rows.Remove(dg)
+                CType(dg.DataBoundItem, DataRowView).Delete()
             End If
         Next
 
