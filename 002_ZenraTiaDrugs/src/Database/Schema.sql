@@ -126,12 +126,12 @@ FROM TblAnbarGardeshHeader AS h
 GO
 -- Issue lines (negative Tedad) under their source store.
 CREATE VIEW ViewAnbarAsnadKhorooji AS
-SELECT FactorDate, AnbarID, Anbar, KalaId AS KalaID, KalaName, Tedad
+SELECT FactorDate, AnbarID, Anbar, KalaId AS KalaID, KalaName, Tedad, UserID
 FROM ViewAnbarGardesh WHERE GardeshType = 2;
 GO
 -- Lines entering a store: receipts into the central store and issues into the store they go to.
 CREATE VIEW ViewAnbarAsnadVoroodi AS
-SELECT FactorDate, AnbarIDDestination, AnbarDestination, KalaId AS KalaID, KalaName, Abs(Tedad) AS Tedad
+SELECT FactorDate, AnbarIDDestination, AnbarDestination, KalaId AS KalaID, KalaName, Abs(Tedad) AS Tedad, UserID
 FROM ViewAnbarGardesh;
 GO
 CREATE VIEW ViewAnbarHeadAsnad AS
