@@ -4,7 +4,7 @@
 ' callers spell it so.
 Imports System.Text.RegularExpressions
 
-''' <summary>Helpers shared by the controls: keyboard language, Latin digits, tool tips.</summary>
+''' <summary>Helpers shared by the controls: keyboard language, tool tips.</summary>
 Friend Module ControlHelpers
     ''' <summary>Culture of each DefaultLan value (Farsi = 0, English = 1, Arabic = 2).</summary>
     Private ReadOnly Codes As String() = {"fa", "en", "ar"}
@@ -22,13 +22,6 @@ Friend Module ControlHelpers
         Dim All = InputLanguage.InstalledInputLanguages
         If All.Count > 1 Then InputLanguage.CurrentInputLanguage = All((All.IndexOf(InputLanguage.CurrentInputLanguage) + 1) Mod All.Count)
         e.Handled = True
-    End Sub
-
-    ''' <summary>Persian and Arabic-Indic digits typed become 0-9 (the program compares numbers and dates as text).</summary>
-    Friend Sub LatinDigit(e As KeyPressEventArgs)
-        Dim C = AscW(e.KeyChar)
-        If C >= &H6F0 AndAlso C <= &H6F9 Then e.KeyChar = ChrW(C - &H6F0 + 48)
-        If C >= &H660 AndAlso C <= &H669 Then e.KeyChar = ChrW(C - &H660 + 48)
     End Sub
 
     ''' <summary>The control's tool tip text ("" when none).</summary>
@@ -138,7 +131,6 @@ Public Class TorlaliaTextBox
 
     Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
         If OnlyNumber Then
-            LatinDigit(e)
             If Not Char.IsControl(e.KeyChar) AndAlso (e.KeyChar < "0"c OrElse e.KeyChar > "9"c) Then e.Handled = True
         End If
         MyBase.OnKeyPress(e)
@@ -185,7 +177,7 @@ End Class
 
 ''' <summary>
 ''' Shamsi (Persian) date box: Text is the date as yyyy/MM/dd (zero-padded, fixed width, so dates
-''' compare as text), or "" when nothing is entered. Typed Persian digits become 0-9.
+''' compare as text), or "" when nothing is entered.
 ''' </summary>
 Public Class TorlaliaCalendar
     Inherits MaskedTextBox
@@ -238,11 +230,6 @@ Public Class TorlaliaCalendar
     Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
         LanguageKey(e, LanguageChangeKey)
         MyBase.OnKeyDown(e)
-    End Sub
-
-    Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
-        LatinDigit(e)
-        MyBase.OnKeyPress(e)
     End Sub
 End Class
 
