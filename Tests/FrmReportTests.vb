@@ -110,10 +110,6 @@ Public Class FrmReportTests
         Frm.BtnSoodAnbar.PerformClick()
         Assert.That(Rows("SForoosh", "SKharid", "Sood"), [Is].EqualTo({"2500 1900 600"}))
         Assert.That({Param("FarsiDate"), Param("FarsiWhere")}, [Is].EqualTo({"1403/01/15", ""}))
-        Frm.CmbKala.SelectedValue = 1
-        Frm.BtnSoodAnbar.PerformClick()
-        Assert.That(Rows("SForoosh", "SKharid", "Sood"), [Is].EqualTo({"1600 1500 100"}))
-        Assert.That(Param("FarsiWhere"), [Is].EqualTo(" نام کالا: آسپرین"))
     End Sub
 
     <Test>

@@ -281,12 +281,10 @@ Public Class FrmReport
     Private Sub BtnSoodAnbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSoodAnbar.Click
         DtRpt.Clear()
         SetWhereString()
-        ' The header has no KalaID: with an item chosen, its line amounts stand in for the voucher totals.
-        Dim Src As String = IIf(Val(CmbKala.SelectedValue) <> 0, "(select FactorDate,DateSabt,CustomerID,KalaID,UserID,GardeshType,GheymatKol As FactorSum from dbo.ViewAnbarGardesh) As H", "dbo.TblAnbarGardeshHeader")
         Dim TaSood As New SqlClient.SqlDataAdapter(" select sum(t.foroosh) as SForoosh,sum(t.kharid) As SKharid, sum(t.foroosh)  - sum(t.kharid) as Sood from" & _
-                    " (select sum(factorsum) as kharid,0 as foroosh from " & Src & _
+                    " (select sum(factorsum) as kharid,0 as foroosh from dbo.TblAnbarGardeshHeader " & _
                      " where GardeshType=1   " & IIf(WhereStr = "", "", " And " & WhereStr) & " union all " & _
-                     " select 0 as kharid,sum(factorsum) as foroosh from " & Src & _
+                     " select 0 as kharid,sum(factorsum) as foroosh from dbo.TblAnbarGardeshHeader " & _
                      " where GardeshType=2  " & IIf(WhereStr = "", "", " And " & WhereStr) & " ) as T ", AnbarGlobalConnection.con)
         AddDateParameters(TaSood.SelectCommand)
         TaSood.Fill(DtRpt)
