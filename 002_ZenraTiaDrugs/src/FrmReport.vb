@@ -148,9 +148,9 @@ Public Class FrmReport
         DtRpt.Clear()
         CrvAnbar.ReportSource = Nothing
         TaRpt = New SqlClient.SqlDataAdapter(" SELECT      Anbar, KalaName, Sum(Tedad) As Movjoodi  FROM         " & _
-                                            "(SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad  " & _
+                                            "(SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad, UserID  " & _
                                             "       FROM         dbo.ViewAnbarAsnadKhorooji                         UNION ALL  " & _
-                                            "                        SELECT     FactorDate, AnbarIDDestination AS AnbarID, AnbarDestination AS Anbar,KalaID, KalaName, Tedad " & _
+                                            "                        SELECT     FactorDate, AnbarIDDestination AS AnbarID, AnbarDestination AS Anbar,KalaID, KalaName, Tedad, UserID " & _
                                             "                        FROM         dbo.ViewAnbarAsnadVoroodi) AS T " & _
                    IIf(WhereStr <> "", " Where " & WhereStr, "") & _
                     " GROUP BY Anbar, KalaName Order By KalaName ", AnbarGlobalConnection.con)
