@@ -1,0 +1,110 @@
+''' <summary>
+''' The drug definition form (FrmSrvDrugs) as the main menu opens it, against a fresh database
+''' holding drugs 5 and 6 in section 1 (codes 1..9999) and 10004 in section 2 (10000..19999).
+''' </summary>
+<TestFixture>
+Public Class FrmSrvDrugsTests
+    Private Frm As ZenraTiaDrugs.FrmSrvDrugs
+
+    <SetUp>
+    Public Sub Open()
+        Db.Fresh()
+        Db.Sql("INSERT INTO TblServices (SrvID, SrvPazCode, SrvName, SectionId, Deleted) VALUES (5, '5', 'Aspirin', 1, 0), (10004, '10004', 'Amoxicillin', 2, 0), (6, '6', 'Brufen', 1, 0)")
+        Frm = New ZenraTiaDrugs.FrmSrvDrugs()
+        Frm.Show()
+        Application.DoEvents()
+    End Sub
+
+    <TearDown>
+    Public Sub Close()
+        Frm.Close()
+        Dialogs.Reset()
+    End Sub
+
+    Private Sub Click(name As String)
+        Ctl(Of Button)(Frm.AliToolbar1, name).PerformClick()
+    End Sub
+
+    Private Sub SearchCode(srvId As Integer)
+        Frm.txtSearchSrvId.Text = srvId.ToString()
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Frm.txtSearchSrvId, {EventArgs.Empty})
+    End Sub
+
+    Private Function Drug(srvId As Integer) As DataTable
+        Return Db.Sql("SELECT SrvPazCode, SrvName, SectionId FROM TblServices WHERE SrvID = " & srvId)
+    End Function
+
+    <Test>
+    Public Sub AddProposesCodeFromSectionRangeAndSaves()
+        Click("btnNewPaz")
+        Frm.cmbSectionId.SelectedIndex = Frm.cmbSectionId.FindStringExact("انبار داروخانه")
+        Assert.That(Frm.tbSrvId.Text, [Is].EqualTo("10005"))
+        Frm.tbSrvName.Text = "Cefixime"
+        Frm.txtSrvPazCode.Text = "C1"
+        Click("btnOk")
+        Assert.That(Drug(10005).Rows(0).ItemArray, [Is].EqualTo({"C1", "Cefixime", 2}))
+        Assert.That(Frm.AliToolbar1.ToolbarMode, [Is].EqualTo(BaseComponent.TorlaliaToolbar.Mode.Move))
+    End Sub
+
+    <Test>
+    Public Sub EmptyAdmissionCodeIsRefused()
+        Click("btnNewPaz")
+        Frm.cmbSectionId.SelectedIndex = Frm.cmbSectionId.FindStringExact("انبار مرکزی")
+        Frm.tbSrvName.Text = "Cefixime"
+        Dialogs.Answer(DialogResult.OK)
+        Click("btnOk")
+        Assert.That(Dialogs.Shown.Single(), Does.Contain("کد پذیرش سرویس الزامی است"))
+        Assert.That(Drug(7).Rows.Count, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub EditSavesTheChanges()
+        SearchCode(6)
+        Click("btnEdit")
+        Frm.tbSrvName.Text = "Brufen 400"
+        Frm.txtSrvPazCode.Text = "B400"
+        Click("btnOk")
+        Assert.That(Drug(6).Rows(0).ItemArray, [Is].EqualTo({"B400", "Brufen 400", 1}))
+    End Sub
+
+    <Test>
+    Public Sub DeleteAfterYes()
+        SearchCode(6)
+        Dialogs.Answer(DialogResult.Yes)
+        Click("btnDelPaz")
+        Assert.That(Drug(6).Rows.Count, [Is].EqualTo(0))
+        Assert.That(Frm.TblServicesBind.Count, [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub DeleteOfDrugUsedByAnAdmissionIsRefused()
+        Db.Sql("INSERT INTO TblPaziresh (SrvID) VALUES (6)")
+        SearchCode(6)
+        Dialogs.Answer(DialogResult.OK)
+        Click("btnDelPaz")
+        Assert.That(Dialogs.Shown.Single(), Does.Contain("پذیرش"))
+        Assert.That(Drug(6).Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub SearchByNameCodeAndSection()
+        Frm.txtSearchSrvName.Text = "Amox"
+        Assert.That(Frm.TblServicesBind.Count, [Is].EqualTo(1))
+        Assert.That(Frm.tbSrvId.Text, [Is].EqualTo("10004"))
+        Frm.txtSearchSrvName.Text = ""
+        SearchCode(6)
+        Assert.That(Frm.tbSrvName.Text, [Is].EqualTo("Brufen"))
+        Frm.CmbSearchSecId.SelectedIndex = Frm.CmbSearchSecId.FindStringExact("انبار مرکزی")
+        Frm.BtnFilterForSecId.PerformClick()
+        Assert.That(Frm.TblServicesBind.Count, [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub AssignToOtherSectionsAndSave()
+        SearchCode(6)
+        Frm.btnOpenSetSrvSecs.PerformClick()
+        GridInput.TypeIn(Frm.DgvSecSrvSecs, "SecIdOnSetSrvSecs", "انبار داروخانه")
+        Frm.BtnSaveSetSrvSec.PerformClick()
+        Assert.That(Db.Sql("SELECT SecID FROM TblSetSrvOnOtherSec WHERE SrvID = 6").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))), [Is].EqualTo({2}))
+    End Sub
+End Class
