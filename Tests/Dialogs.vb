@@ -40,7 +40,9 @@ Public Module Dialogs
         If Pending.Count = 0 Then Tick.Stop() : Return
         For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If F.Visible AndAlso F.Modal AndAlso Seen.Add(F) Then
-                Shown.Add(String.Join(" ", AllControls(F).Where(Function(C) TypeOf C Is Label).Select(Function(C) C.Text)))
+                ' Mono's MessageBox (MsgBox) draws its text itself, from its field msgbox_text.
+                Dim Text = F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Shown.Add(If(Text IsNot Nothing, CStr(Text.GetValue(F)), String.Join(" ", AllControls(F).Where(Function(C) TypeOf C Is Label).Select(Function(C) C.Text))))
                 Pending.Dequeue()(F)
                 Return
             End If

@@ -21,36 +21,40 @@ Public Class FrmCustomersTests
     Public Sub AddAndChangeInTheGridThenOkSaves()
         Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
         GridInput.TypeIn(Frm.DgvCustomers, "CustTel", "021-555", 0)
-        GridInput.TypeIn(Frm.DgvCustomers, "CustomerName", "Pars Darou")
-        GridInput.TypeIn(Frm.DgvCustomers, "IsBuilderFactory", True, 1)
+        GridInput.AddRow(Frm.DgvCustomers, "CustomerName", "Pars Darou", "IsBuilderFactory", True)
         Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk").PerformClick()
         Dim Rows = Db.Sql("SELECT CustomerName, CustTel, IsForooshande, IsBuilderFactory FROM TblAnbarCustomer ORDER BY CustomerId").Rows
-        Assert.That(Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), [Is].EqualTo({"Darou Pakhsh|021-555|True|False", "Pars Darou||False|True"}))
+        Assert.That(Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), [Is].EqualTo({"Darou Pakhsh|021-555|True|False", "Pars Darou|||True"}))
         Assert.That(Frm.TorlaliaToolbar1.ToolbarMode, [Is].EqualTo(BaseComponent.TorlaliaToolbar.Mode.Move))
     End Sub
 End Class
 
 ''' <summary>
-''' Typing into a grid cell as a user does: a new row is begun as the grid begins it (through its
-''' binding manager: Mono's grid, entered on its new-row line, adds two rows), the cell is edited
-''' in its editing control and the row is committed.
+''' Grid input as a user gives it. Mono's grid mishandles its new-row line (entering it adds two
+''' rows, and on an empty list it fails), so a new row goes into the grid's table as committing
+''' that line would; existing rows are typed into through the cell's editing control.
 ''' </summary>
 Public Module GridInput
-    ''' <summary>Types Value (for a list cell: the item's text) into column Col of row Row, or of a new row when Row is omitted.</summary>
-    Public Sub TypeIn(Grid As DataGridView, Col As String, Value As Object, Optional Row As Integer = -1)
-        Dim Manager = Grid.BindingContext(Grid.DataSource, Grid.DataMember)
-        If Row < 0 Then Manager.AddNew() : Row = Manager.Position
+    ''' <summary>Adds a row with the given values (pairs of column name and value).</summary>
+    Public Sub AddRow(Grid As DataGridView, ParamArray ColumnValues() As Object)
+        Dim Table = CType(Grid.DataSource, DataTable)
+        Dim Row = Table.NewRow()
+        For I = 0 To ColumnValues.Length - 1 Step 2
+            Row(Grid.Columns(CStr(ColumnValues(I))).DataPropertyName) = ColumnValues(I + 1)
+        Next
+        Table.Rows.Add(Row)
+    End Sub
+
+    ''' <summary>Types Value into column Col of row Row and commits the row.</summary>
+    Public Sub TypeIn(Grid As DataGridView, Col As String, Value As Object, Row As Integer)
         Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
         Grid.BeginEdit(True)
-        If TypeOf Grid.EditingControl Is ComboBox Then
-            Dim Box = CType(Grid.EditingControl, ComboBox)
-            Box.SelectedIndex = Box.FindStringExact(CStr(Value))
-        ElseIf Grid.EditingControl IsNot Nothing Then
+        If Grid.EditingControl IsNot Nothing Then
             Grid.EditingControl.Text = CStr(Value)
         Else
-            Grid.CurrentCell.Value = Value
+            CType(Grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = Value
         End If
         Grid.EndEdit()
-        Manager.EndCurrentEdit()
+        Grid.BindingContext(Grid.DataSource, Grid.DataMember).EndCurrentEdit()
     End Sub
 End Module

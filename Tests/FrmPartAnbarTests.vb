@@ -21,8 +21,7 @@ Public Class FrmPartAnbarTests
     Public Sub AddAndChangeRoomsThenOkSaves()
         Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
         GridInput.TypeIn(Frm.DgvPartAnbar, "PartAnbarName", "Cold room", 0)
-        GridInput.TypeIn(Frm.DgvPartAnbar, "PartAnbarId", 2)
-        GridInput.TypeIn(Frm.DgvPartAnbar, "PartAnbarName", "Shelf B", 1)
+        GridInput.AddRow(Frm.DgvPartAnbar, "PartAnbarId", 2, "PartAnbarName", "Shelf B")
         Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk").PerformClick()
         Dim Rows = Db.Sql("SELECT PartAnbarID, PartAnbarName FROM TblPartAnbar ORDER BY PartAnbarID").Rows
         Assert.That(Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), [Is].EqualTo({"1|Cold room", "2|Shelf B"}))

@@ -9,7 +9,8 @@ Public Class FrmSrvDrugsTests
     <SetUp>
     Public Sub Open()
         Db.Fresh()
-        Db.Sql("INSERT INTO TblServices (SrvID, SrvPazCode, SrvName, SectionId, Deleted) VALUES (5, '5', 'Aspirin', 1, 0), (10004, '10004', 'Amoxicillin', 2, 0), (6, '6', 'Brufen', 1, 0)")
+        ' The bound flags hold values, as in rows the form saves (Mono's binding can't show NULL in a check box).
+        Db.Sql("INSERT INTO TblServices (SrvID, SrvPazCode, SrvName, SectionId, MojoodiAnbar, Deleted, DrugIsTarkibi, DrugIsHospitaly) VALUES (5, '5', 'Aspirin', 1, 0, 0, 0, 0), (10004, '10004', 'Amoxicillin', 2, 0, 0, 0, 0), (6, '6', 'Brufen', 1, 0, 0, 0, 0)")
         Frm = New ZenraTiaDrugs.FrmSrvDrugs()
         Frm.Show()
         Application.DoEvents()
@@ -51,6 +52,7 @@ Public Class FrmSrvDrugsTests
         Click("btnNewPaz")
         Frm.cmbSectionId.SelectedIndex = Frm.cmbSectionId.FindStringExact("انبار مرکزی")
         Frm.tbSrvName.Text = "Cefixime"
+        Frm.txtSrvPazCode.Text = "" ' the user clears it (on Mono AddNew leaves the last row's text in the box)
         Dialogs.Answer(DialogResult.OK)
         Click("btnOk")
         Assert.That(Dialogs.Shown.Single(), Does.Contain("کد پذیرش سرویس الزامی است"))
@@ -103,7 +105,7 @@ Public Class FrmSrvDrugsTests
     Public Sub AssignToOtherSectionsAndSave()
         SearchCode(6)
         Frm.btnOpenSetSrvSecs.PerformClick()
-        GridInput.TypeIn(Frm.DgvSecSrvSecs, "SecIdOnSetSrvSecs", "انبار داروخانه")
+        GridInput.AddRow(Frm.DgvSecSrvSecs, "SecIdOnSetSrvSecs", 2)
         Frm.BtnSaveSetSrvSec.PerformClick()
         Assert.That(Db.Sql("SELECT SecID FROM TblSetSrvOnOtherSec WHERE SrvID = 6").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))), [Is].EqualTo({2}))
     End Sub

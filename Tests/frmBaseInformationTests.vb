@@ -52,6 +52,7 @@ Public Class frmBaseInformationTests
 
     <Test>
     Public Sub EditSavesTheName()
+        Frm.lstType.SelectedIndex = Frm.lstType.FindStringExact("واحد شمارش")
         Frm.lstInfo.SelectedIndex = Frm.lstInfo.FindStringExact("جعبه")
         Click("btnEdit")
         Frm.tbNewDesc.Text = "بسته"
@@ -61,6 +62,7 @@ Public Class frmBaseInformationTests
 
     <Test>
     Public Sub DeleteRemovesTheEntry()
+        Frm.lstType.SelectedIndex = Frm.lstType.FindStringExact("واحد شمارش")
         Frm.lstInfo.SelectedIndex = Frm.lstInfo.FindStringExact("جعبه")
         Click("btnDelPaz")
         Assert.That(Entries(), [Is].EqualTo({"1|1|عدد", "3|2|دارویی"}))
