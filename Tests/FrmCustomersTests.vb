@@ -1,0 +1,60 @@
+''' <summary>The buyers, sellers and manufacturers form (FrmCustomers) as the main menu opens it.</summary>
+<TestFixture>
+Public Class FrmCustomersTests
+    Private Frm As ZenraTiaDrugs.FrmCustomers
+
+    <SetUp>
+    Public Sub Open()
+        Db.Fresh()
+        Db.Sql("INSERT INTO TblAnbarCustomer (CustomerName, IsKharidar, IsForooshande, IsTahvilGirande, IsAnbarDar, IsBuilderFactory) VALUES ('Darou Pakhsh', 0, 1, 0, 0, 0)")
+        Frm = New ZenraTiaDrugs.FrmCustomers()
+        Frm.Show()
+    End Sub
+
+    <TearDown>
+    Public Sub Close()
+        Frm.Close()
+        Dialogs.Reset()
+    End Sub
+
+    <Test>
+    Public Sub AddAndChangeInTheGridThenOkSaves()
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
+        GridInput.TypeIn(Frm.DgvCustomers, "CustTel", "021-555", 0)
+        GridInput.AddRow(Frm.DgvCustomers, "CustomerName", "Pars Darou", "IsBuilderFactory", True)
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk").PerformClick()
+        Dim Rows = Db.Sql("SELECT CustomerName, CustTel, IsForooshande, IsBuilderFactory FROM TblAnbarCustomer ORDER BY CustomerId").Rows
+        Assert.That(Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), [Is].EqualTo({"Darou Pakhsh|021-555|True|False", "Pars Darou|||True"}))
+        Assert.That(Frm.TorlaliaToolbar1.ToolbarMode, [Is].EqualTo(BaseComponent.TorlaliaToolbar.Mode.Move))
+    End Sub
+End Class
+
+''' <summary>
+''' Grid input as a user gives it. Mono's grid mishandles its new-row line (entering it adds two
+''' rows, and on an empty list it fails), so a new row goes into the grid's table as committing
+''' that line would; existing rows are typed into through the cell's editing control.
+''' </summary>
+Public Module GridInput
+    ''' <summary>Adds a row with the given values (pairs of column name and value).</summary>
+    Public Sub AddRow(Grid As DataGridView, ParamArray ColumnValues() As Object)
+        Dim Table = CType(Grid.DataSource, DataTable)
+        Dim Row = Table.NewRow()
+        For I = 0 To ColumnValues.Length - 1 Step 2
+            Row(Grid.Columns(CStr(ColumnValues(I))).DataPropertyName) = ColumnValues(I + 1)
+        Next
+        Table.Rows.Add(Row)
+    End Sub
+
+    ''' <summary>Types Value into column Col of row Row and commits the row.</summary>
+    Public Sub TypeIn(Grid As DataGridView, Col As String, Value As Object, Row As Integer)
+        Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
+        Grid.BeginEdit(True)
+        If Grid.EditingControl IsNot Nothing Then
+            Grid.EditingControl.Text = CStr(Value)
+        Else
+            CType(Grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = Value
+        End If
+        Grid.EndEdit()
+        Grid.BindingContext(Grid.DataSource, Grid.DataMember).EndCurrentEdit()
+    End Sub
+End Module
