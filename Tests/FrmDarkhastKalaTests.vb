@@ -75,7 +75,9 @@ Public Class FrmDarkhastKalaTests
         Open()
         Click("btnEdit")
         AddLine(10002, "25")
+        ' Typed into the approved quantity of the first line, then the user moves to the next line.
         Frm.Dgv.Rows.Cast(Of DataGridViewRow)().First(Function(R) R.Cells("KalaId").Value = 10001).Cells("TedadTaeed").Value = 35
+        Frm.Dgv.CurrentCell = Frm.Dgv.Rows(1).Cells("TedadTaeed")
         Click("btnOk")
         Assert.That(Lines(), [Is].EqualTo("10001/40/35 10002/25/25"))
     End Sub
@@ -85,8 +87,9 @@ Public Class FrmDarkhastKalaTests
         SeedRequest()
         Open()
         Click("btnEdit")
-        AddLine(10003, "")
+        ' No item first: under Mono, clearing a combo whose shared list sits on another row moves it back to the first item.
         AddLine(0, "5")
+        AddLine(10003, "")
         Assert.That(Frm.Dgv.Rows.Count, [Is].EqualTo(2))
     End Sub
 

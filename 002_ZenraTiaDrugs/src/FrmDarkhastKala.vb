@@ -296,10 +296,11 @@ Public Class FrmDarkhastKala
             Dr.Item("TedadTaeed") = Val(txtTedad.Text)
             Dim Duplicate As Boolean = False
             ' Lines that already hold this kala are removed first, so entering a kala again
-            ' replaces its quantity instead of adding a second line.
-            For Each R As DataGridViewRow In Dgv.Rows
+            ' replaces its quantity instead of adding a second line. The loop walks a copy of the
+            ' rows and deletes the bound line, which the grid then drops.
+            For Each R As DataGridViewRow In Dgv.Rows.Cast(Of DataGridViewRow).ToList
                 If Val(R.Cells("KalaId").Value) = Val(CmbKala.SelectedValue) Then
-                    Dgv.Rows.Remove(R)
+                    CType(R.DataBoundItem, DataRowView).Delete()
                 End If
 
             Next
@@ -327,9 +328,9 @@ Public Class FrmDarkhastKala
         If DtAranHead.Rows.Count = 1 Then
             txtDatedarkhast.Text = DtAranHead.Rows(0).Item("Datedarkhast").ToString
             txtTimeSabt.Text = DtAranHead.Rows(0).Item("TimeSabt").ToString
-            CmbAnbarId.SelectedValue = DtAranHead.Rows(0).Item("AnbarId").ToString
-            CmbUserId.SelectedValue = DtAranHead.Rows(0).Item("UserId").ToString
-            CmbUserIDTaeed.SelectedValue = DtAranHead.Rows(0).Item("UserIdTaeed").ToString
+            CmbAnbarId.SelectedValue = DtAranHead.Rows(0).Item("AnbarId")
+            CmbUserId.SelectedValue = DtAranHead.Rows(0).Item("UserId")
+            CmbUserIDTaeed.SelectedValue = DtAranHead.Rows(0).Item("UserIdTaeed")
             txtDateTaeed.Text = DtAranHead.Rows(0).Item("DateTaeed").ToString
             txtTimeTaeed.Text = DtAranHead.Rows(0).Item("TimeTaeed").ToString
         Else
