@@ -328,9 +328,9 @@ Public Class FrmDarkhastKala
         If DtAranHead.Rows.Count = 1 Then
             txtDatedarkhast.Text = DtAranHead.Rows(0).Item("Datedarkhast").ToString
             txtTimeSabt.Text = DtAranHead.Rows(0).Item("TimeSabt").ToString
-            CmbAnbarId.SelectedValue = DtAranHead.Rows(0).Item("AnbarId")
-            CmbUserId.SelectedValue = DtAranHead.Rows(0).Item("UserId")
-            CmbUserIDTaeed.SelectedValue = DtAranHead.Rows(0).Item("UserIdTaeed")
+            CmbAnbarId.SelectedValue = DtAranHead.Rows(0).Item("AnbarId").ToString
+            CmbUserId.SelectedValue = DtAranHead.Rows(0).Item("UserId").ToString
+            CmbUserIDTaeed.SelectedValue = DtAranHead.Rows(0).Item("UserIdTaeed").ToString
             txtDateTaeed.Text = DtAranHead.Rows(0).Item("DateTaeed").ToString
             txtTimeTaeed.Text = DtAranHead.Rows(0).Item("TimeTaeed").ToString
         Else

@@ -330,6 +330,28 @@ Public Class TorlaliaCombo
         End Set
     End Property
 
+    ''' <summary>
+    ''' Selects the item whose value equals the given one converted to the item value's type, as the
+    ''' .NET ComboBox does for a DataTable list (Mono's compares the types as well).
+    ''' </summary>
+    Public Shadows Property SelectedValue As Object
+        Get
+            Return MyBase.SelectedValue
+        End Get
+        Set(value As Object)
+            If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso ValueMember <> "" Then
+                For Each Item In Items
+                    Dim V = FilterItemOnProperty(Item, ValueMember)
+                    Try
+                        If V IsNot Nothing AndAlso Not IsDBNull(V) AndAlso V.Equals(Convert.ChangeType(value, V.GetType())) Then value = V : Exit For
+                    Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+                    End Try
+                Next
+            End If
+            MyBase.SelectedValue = value
+        End Set
+    End Property
+
     ''' <summary>Blocks changes by the user; code can still set the selection.</summary>
     Public Property IsReadOnly As Boolean
         Get
