@@ -2,50 +2,9 @@
 ' DS_BasicInfoTableAdapters part is missing): only the members frmBaseInformation calls.
 Namespace DS_BasicInfoTableAdapters
 
-    ''' <summary>Connection and ClearBeforeFill as the generated adapters have them; runs parameterized SQL.</summary>
-    Public MustInherit Class BasicInfoAdapterBase
-        Inherits System.ComponentModel.Component
-        Private _connection As SqlConnection
-        Public Property ClearBeforeFill As Boolean = True
-
-        Friend Property Connection As SqlConnection
-            Get
-                If _connection Is Nothing Then _connection = New SqlConnection(My.Settings.DandanpezeshkiConnectionString)
-                Return _connection
-            End Get
-            Set(value As SqlConnection)
-                _connection = value
-            End Set
-        End Property
-
-        Protected Function Command(sql As String, ParamArray nameValues() As Object) As SqlCommand
-            Dim Cmd As New SqlCommand(sql, Connection)
-            For i As Integer = 0 To nameValues.Length - 1 Step 2
-                Cmd.Parameters.AddWithValue(CStr(nameValues(i)), If(nameValues(i + 1), DBNull.Value))
-            Next
-            Return Cmd
-        End Function
-
-        Protected Function FillTable(table As DataTable, sql As String, ParamArray nameValues() As Object) As Integer
-            If ClearBeforeFill Then table.Clear()
-            Return New SqlDataAdapter(Command(sql, nameValues)).Fill(table)
-        End Function
-
-        Protected Function Execute(sql As String, ParamArray nameValues() As Object) As Integer
-            Dim Cmd As SqlCommand = Command(sql, nameValues)
-            Dim WasClosed As Boolean = Cmd.Connection.State = ConnectionState.Closed
-            If WasClosed Then Cmd.Connection.Open()
-            Try
-                Return Cmd.ExecuteNonQuery()
-            Finally
-                If WasClosed Then Cmd.Connection.Close()
-            End Try
-        End Function
-    End Class
-
     ''' <summary>The categories of base information (TblAnbarTypeBasicInfo).</summary>
     Public Class TblAnbarTypeBasicInfoTableAdapter
-        Inherits BasicInfoAdapterBase
+        Inherits TableAdapterBase
 
         Public Function Fill(dataTable As DS_BasicInfo.TblAnbarTypeBasicInfoDataTable) As Integer
             Return FillTable(dataTable, "SELECT TypeID, [Desc] FROM TblAnbarTypeBasicInfo")
@@ -54,7 +13,7 @@ Namespace DS_BasicInfoTableAdapters
 
     ''' <summary>The entries of base information (TblAnbarInfoBasic), by category.</summary>
     Public Class TblAnbarInfoBasicTableAdapter
-        Inherits BasicInfoAdapterBase
+        Inherits TableAdapterBase
 
         Public Function Fill(dataTable As DS_BasicInfo.TblAnbarInfoBasicDataTable) As Integer
             Return FillTable(dataTable, "SELECT Id, TypeID, [Desc] FROM TblAnbarInfoBasic")

@@ -33,30 +33,10 @@ Namespace Ds_UsersTableAdapters
     ''' </summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"), Global.System.ComponentModel.ToolboxItem(True)>
     Public Class TblUsersTableAdapter
-        Inherits Global.System.ComponentModel.Component
-
-        Private ReadOnly _adapter As New SqlDataAdapter(New SqlCommand(
-            "Select UserID, UserName, PassWord, Name, UsPerm, Manager From TblUsers Order By UserID"))
-
-        ''' <summary>
-        ''' The connection to read from; the program's connection string when none was set.
-        ''' </summary>
-        Friend Property Connection() As SqlConnection
-            Get
-                If _adapter.SelectCommand.Connection Is Nothing Then _adapter.SelectCommand.Connection = New SqlConnection(My.Settings.DandanpezeshkiConnectionString)
-                Return _adapter.SelectCommand.Connection
-            End Get
-            Set(ByVal value As SqlConnection)
-                _adapter.SelectCommand.Connection = value
-            End Set
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean = True
+        Inherits TableAdapterBase
 
         Public Overridable Function Fill(ByVal dataTable As Ds_Users.TblUsersDataTable) As Integer
-            _adapter.SelectCommand.Connection = Connection
-            If ClearBeforeFill Then dataTable.Clear()
-            Return _adapter.Fill(dataTable)
+            Return FillTable(dataTable, "Select UserID, UserName, PassWord, Name, UsPerm, Manager From TblUsers Order By UserID")
         End Function
     End Class
 End Namespace
