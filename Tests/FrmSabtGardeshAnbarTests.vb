@@ -104,6 +104,21 @@ Public Class FrmSabtGardeshAnbarTests
     End Sub
 
     <Test>
+    Public Sub KeysInCombosReachTheFormOnce()
+        Receipt(1, "1403/01/01", 1, 10, 100)
+        Open(GT.KhoroojKala)
+        KeyIn(F.CmbAnbarIdDestination, Keys.F6)
+        Assert.That(F.TblAnbarGardeshHeaderBindingSource.Count, [Is].EqualTo(1))
+        PickStore()
+        F.txtFactorDate.Text = "1403/01/12"
+        F.BtnSaveHeader.PerformClick()
+        Line(1, 4, 100)
+        PickStore()
+        KeyIn(F.CmbKala, Keys.F2)
+        Assert.That(Val(Db.Sql("Select FactorSum From TblAnbarGardeshHeader Where SanadID=2").Rows(0)(0).ToString), [Is].EqualTo(400))
+    End Sub
+
+    <Test>
     Public Sub IssueLineAboveStockIsRefused()
         NewIssue()
         Dialogs.Answer(DialogResult.OK)
@@ -120,6 +135,18 @@ Public Class FrmSabtGardeshAnbarTests
         Click("btnOk")
         Assert.That(Dialogs.Shown.Single(), Does.Contain("وارد کردن تاریخ الزامی است"))
         Assert.That(Db.Sql("Select * From TblAnbarGardeshHeader").Rows.Count, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub FirstVoucherKeepsItsLinesAfterOkAndItsTotalAfterAnEdit()
+        Open(GT.VoroodKala)
+        NewVoucher()
+        Line(1, 2, 100)
+        Click("btnOk")
+        Assert.That({Lines().Rows.Count, Val(F.txtFactorSum.Text)}, [Is].EqualTo({1, 200}))
+        Click("btnEdit")
+        Click("btnOk")
+        Assert.That(Val(Db.Sql("Select FactorSum From TblAnbarGardeshHeader").Rows(0)(0).ToString), [Is].EqualTo(200))
     End Sub
 
     <Test>
@@ -158,6 +185,7 @@ Public Class FrmSabtGardeshAnbarTests
         F.txtSanandNoSearch.Text = "2"
         F.BtnSearch.PerformClick()
         Assert.That({B.Count.ToString, CType(B.List(0), DataRowView)("SanadID").ToString, F.BtnSearch.Text}, [Is].EqualTo({"1", "2", "نمایش همه"}))
+        Assert.That({F.txtSanadID.Text, F.txtFactorDate.Text, Lines().Rows(0)("KalaId").ToString}, [Is].EqualTo({"2", "1403/01/02", "2"}), "the found voucher is shown")
         F.BtnSearch.PerformClick()
         Assert.That({B.Count.ToString, F.BtnSearch.Text}, [Is].EqualTo({"3", "جستجو"}))
     End Sub

@@ -48,15 +48,29 @@ Public Class FrmSrvDrugsTests
     End Sub
 
     <Test>
+    Public Sub SecondDrugAddedKeepsItsOwnValues()
+        For Each NewDrug In {({"انبار داروخانه", "Cefixime"}), ({"انبار مرکزی", "Zinc"})}
+            Click("btnNewPaz")
+            Frm.cmbSectionId.SelectedIndex = Frm.cmbSectionId.FindStringExact(NewDrug(0))
+            Frm.tbSrvName.Text = NewDrug(1)
+            Frm.txtSrvPazCode.Text = NewDrug(1)
+            If NewDrug(1) = "Cefixime" Then Frm.txtBarCode.Text = "111"
+            Frm.ValidateChildren()
+            Click("btnOk")
+        Next
+        Assert.That(Db.Sql("SELECT SrvID, SrvName, BarCode FROM TblServices ORDER BY SrvID").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)),
+                    [Is].EqualTo({"5|Aspirin|", "6|Brufen|", "7|Zinc|", "10004|Amoxicillin|", "10005|Cefixime|111"}))
+    End Sub
+
+    <Test>
     Public Sub EmptyAdmissionCodeIsRefused()
         Click("btnNewPaz")
-        Frm.cmbSectionId.SelectedIndex = Frm.cmbSectionId.FindStringExact("انبار مرکزی")
+        Frm.cmbSectionId.SelectedIndex = Frm.cmbSectionId.FindStringExact("انبار داروخانه")
         Frm.tbSrvName.Text = "Cefixime"
-        Frm.txtSrvPazCode.Text = "" ' the user clears it (on Mono AddNew leaves the last row's text in the box)
         Dialogs.Answer(DialogResult.OK)
         Click("btnOk")
         Assert.That(Dialogs.Shown.Single(), Does.Contain("کد پذیرش سرویس الزامی است"))
-        Assert.That(Drug(7).Rows.Count, [Is].EqualTo(0))
+        Assert.That(Drug(10005).Rows.Count, [Is].EqualTo(0))
     End Sub
 
     <Test>

@@ -10,4 +10,9 @@ Public Module Ui
     Public Sub Press(frm As Form, key As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(key)})
     End Sub
+
+    ''' <summary>Sends a key down to a control as the message loop does; the form previews it from there.</summary>
+    Public Sub KeyIn(ctl As Control, key As Keys)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {Message.Create(ctl.Handle, &H100, New IntPtr(key), IntPtr.Zero)})
+    End Sub
 End Module

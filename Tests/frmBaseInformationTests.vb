@@ -43,6 +43,7 @@ Public Class frmBaseInformationTests
 
     <Test>
     Public Sub EmptyNameIsRefused()
+        Frm.lstType.SelectedIndex = Frm.lstType.FindStringExact("واحد شمارش")
         Click("btnNewPaz")
         Dialogs.Answer(DialogResult.OK)
         Click("btnOk")

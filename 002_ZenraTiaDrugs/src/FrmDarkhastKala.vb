@@ -112,6 +112,8 @@ Public Class FrmDarkhastKala
     Private Sub AliToolbar1_BtnAdd_Click() Handles AliToolbar1.BtnAdd_Click
         AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Add
         BindDarkhast.AddNew()
+        ' Mono's AddNew leaves the position on the old row; .NET moves to the new one.
+        BindDarkhast.MoveLast()
         ' With id 0, TextChanged finds no header, clears the header fields and loads an empty
         ' detail grid.
         txtDarkhastId.Text = 0

@@ -53,6 +53,9 @@ Partial Public Class FrmSabtGardeshAnbar
             ' A customer value of 0 means no customer filter.
             If CmbCustomerSearch.SelectedValue <> 0 Then Filter = IIf(Filter = "", " CustomerId=" & Val(CmbCustomerSearch.SelectedValue), Filter & " And CustomerId=" & Val(CmbCustomerSearch.SelectedValue))
 
+            ' Mono keeps the position when a filter leaves fewer rows, past the rows found; .NET moves to one
+            ' of them. From the first row Mono shows the first one found.
+            If Filter <> String.Empty Then TblAnbarGardeshHeaderBindingSource.MoveFirst()
             If Filter <> String.Empty Then TblAnbarGardeshHeaderBindingSource.Filter = Filter
         Else
             BtnSearch.Text = "جستجو"
@@ -170,7 +173,7 @@ Partial Public Class FrmSabtGardeshAnbar
         Dim MovjoodiAnbar As Decimal = ClsTools.GetMovjoodi(ID, AnbarMarkaziID)
 
         txtTedad.ToolTipText = "موجودی فعلی : " & MovjoodiAnbar
-        Label12.Text = "نام دارو" & "    موجودی فعلی:" & MovjoodiAnbar
+        Label15.Text = "نام دارو" & "    موجودی فعلی:" & MovjoodiAnbar
 
     End Sub
 

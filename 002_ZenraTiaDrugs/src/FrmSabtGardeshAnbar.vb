@@ -80,6 +80,8 @@ Partial Public Class FrmSabtGardeshAnbar
         ' load.
         DtGardeshHeader.Clear()
         DtGardeshDetails.Clear()
+        ' Mono keeps a bound box's text while its table is empty; .NET blanks it, so the refill's TextChanged reloads the lines.
+        txtSanadID.Text = ""
         If GardeshType = GardeshType_.KhoroojKala Then
             Text = "خروج کالا"
         Else : Text = "ورود کالا"
@@ -251,6 +253,8 @@ Partial Public Class FrmSabtGardeshAnbar
     Private Sub TorlaliaToolbar1_BtnAdd_Click() Handles TorlaliaToolbar1.BtnAdd_Click
 
         TblAnbarGardeshHeaderBindingSource.AddNew()
+        ' Mono's AddNew leaves the position on the old row; .NET moves to the new one.
+        TblAnbarGardeshHeaderBindingSource.MoveLast()
         EmptyControl()
         Dim Max As Object
         ' Voucher numbers are counted separately for each GardeshType. If the highest incoming

@@ -34,6 +34,10 @@ Public Class FrmSrvDrugs
     ''' </summary>
     Private Sub frmServices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         _WorkByID.BaseConnection = con
+        ' Mono's binding can't put a NULL bit in a check box, as a new row holds; .NET shows it unchecked.
+        For Each Chk In {ChkMojoodi, CHBDeleteSrv, ChkDrugIsHospitaly, ChkDrugIsTarkibi}
+            Chk.DataBindings("Checked").NullValue = False
+        Next
         FillComboBasic()
         Me.TblServicesTA.Connection = con
         Me.TblServicesTA.FillBySrvDrug(Me.DS_Services.TblServices)
@@ -147,6 +151,8 @@ Public Class FrmSrvDrugs
         Try
 
             TblServicesBind.AddNew()
+            ' Mono's AddNew leaves the position on the old row; .NET moves to the new one.
+            TblServicesBind.MoveLast()
         Catch ex As Exception
 
         End Try
@@ -272,6 +278,11 @@ Public Class FrmSrvDrugs
         Try
 
 
+            ' Mono's EndEdit doesn't first write the bound boxes into the row, as .NET's does (passing over
+            ' a value that doesn't convert, such as an empty number).
+            For Each B As Binding In TblServicesBind.CurrencyManager.Bindings
+                Try : B.WriteValue() : Catch : End Try
+            Next
             TblServicesBind.EndEdit()
 
             SaveSrv()

@@ -7,6 +7,10 @@ Public Class FrmUsers
     Private Sub frmDefUsers_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TblUsersTA.Connection = con
         Me.TblUsersTA.Fill(Me.Ds_Users.TblUsers)
+        ' Mono's binding can't put a NULL bit in a check box, as a new row holds; .NET shows it unchecked.
+        CheckBox1.DataBindings("Checked").NullValue = False
+        ' A new row's empty UsPerm fails in CurrentChanged; .NET's binding swallows that, Mono's passes it on.
+        Ds_Users.TblUsers.Columns("UsPerm").DefaultValue = ""
 
 
     End Sub
@@ -17,6 +21,8 @@ Public Class FrmUsers
 
     Private Sub AliToolbar1_BtnAdd_Click() Handles AliToolbar1.BtnAdd_Click
         Me.TblUsersBindingSource.AddNew()
+        ' Mono's AddNew leaves the position on the old row; .NET moves to the new one.
+        Me.TblUsersBindingSource.MoveLast()
         Dim cmd As New SqlClient.SqlCommand("Select Max(UserID) from TblUsers", con)
         Dim M As Integer = 0
         OpenConnection()

@@ -31,6 +31,8 @@ Partial Public Class frmBaseInformation
 
     Private Sub AliToolbar1_BtnAdd_Click1() Handles AliToolbar1.BtnAdd_Click
         TblInfoBasicBind.AddNew()
+        ' Mono's AddNew leaves the position on the old row; .NET moves to the new one.
+        TblInfoBasicBind.MoveLast()
         AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Add
         tbNewDesc.Select()
 

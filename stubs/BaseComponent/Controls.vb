@@ -405,6 +405,14 @@ Public Class TorlaliaCombo
         MyBase.OnKeyDown(e)
     End Sub
 
+    ''' <summary>
+    ''' Mono's ComboBox previews each key with the form itself, then hands it to its inner text box,
+    ''' which asks here to preview it again: the form gets each key once, as on .NET.
+    ''' </summary>
+    Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
+        Return False
+    End Function
+
     Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
         If ReadOnlyValue OrElse (NotSoundOnEnter AndAlso e.KeyChar = ChrW(Keys.Enter)) Then e.Handled = True
         MyBase.OnKeyPress(e)
