@@ -36,6 +36,21 @@ Public Class FrmSrvDrugsTests
     End Function
 
     <Test>
+    Public Sub TheMenuOpensItListingTheDrugs()
+        Dim Menu = ZenraTiaDrugs.Program.NewMainForm()
+        Dim Count As Integer
+        Menu.Show()
+        Application.DoEvents()
+        Dialogs.Handle(Sub(F)
+                           Count = CType(F, ZenraTiaDrugs.FrmSrvDrugs).DGVServices.Rows.Count
+                           F.Close()
+                       End Sub)
+        Menu.BtnDefKala.PerformClick()
+        Menu.Dispose()
+        Assert.That(Count, [Is].EqualTo(3))
+    End Sub
+
+    <Test>
     Public Sub AddProposesCodeFromSectionRangeAndSaves()
         Click("btnNewPaz")
         Frm.cmbSectionId.SelectedIndex = Frm.cmbSectionId.FindStringExact("انبار داروخانه")

@@ -40,6 +40,9 @@ Public Class FrmSrvDrugs
         Next
         FillComboBasic()
         Me.TblServicesTA.Connection = con
+        ' On Mono the fill stops when the bindings it moves query con while its reader is open (.NET's
+        ' binding swallows that error), so the drugs are read on a connection of their own.
+        Me.TblServicesTA.Connection = New SqlClient.SqlConnection(con.ConnectionString)
         Me.TblServicesTA.FillBySrvDrug(Me.DS_Services.TblServices)
         _FillComplete = True
         _WorkByID.DLookField("TblPazireshTanzim", "InsIdReplace", AzadInsID, 0, "  UserID=" & My.Settings.ActiveUserID)

@@ -103,6 +103,18 @@ Public Class TorlaliaTextBox
 
     Private Tip As ToolTip
 
+    ''' <summary>
+    ''' An empty box bound to a column that is not text stores DBNull, as .NET's binding does. Mono's
+    ''' fails to convert "", then keeps the focus in the box and the form from closing.
+    ''' </summary>
+    Public Sub New()
+        AddHandler DataBindings.CollectionChanged, Sub(s, e) If e.Action = ComponentModel.CollectionChangeAction.Add Then AddHandler CType(e.Element, Binding).Parse, AddressOf EmptyIsNull
+    End Sub
+
+    Private Sub EmptyIsNull(sender As Object, e As ConvertEventArgs)
+        If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+    End Sub
+
     ''' <summary>Keyboard language switched to when the box is entered.</summary>
     Public Property DefaultLanguage As DefaultLan = DefaultLan.Farsi
     ''' <summary>Key that switches to the next keyboard language.</summary>
