@@ -72,6 +72,14 @@ Public Class FrmSabtGardeshAnbarTests
         Assert.That(D.Cast(Of DataRow).Select(Function(R) String.Join(" ", R.ItemArray.Select(Function(V) Val(V.ToString)))), [Is].EqualTo({"1 2 200", "2 3 150"}))
     End Sub
 
+    <Test>
+    Public Sub LineShowsTheDrugsName()
+        Open(GT.VoroodKala)
+        NewVoucher()
+        Line(2, 1, 100)
+        Assert.That(F.DgvDetails.Rows(0).Cells("KalaId").FormattedValue, [Is].EqualTo("ژلوفن"))
+    End Sub
+
     ''' <summary>Ten of item 1 received at 100, then a new issue to the pharmacy store with its header saved.</summary>
     Private Sub NewIssue()
         Receipt(1, "1403/01/01", 1, 10, 100)

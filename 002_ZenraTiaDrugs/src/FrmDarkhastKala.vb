@@ -9,6 +9,7 @@ Public Class FrmDarkhastKala
     Dim ClsTools As New ClsTools
     Dim DtKala1 As New DataTable
     Private Sub FrmDarkhastKala_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoGrid.NamedCombos(Dgv)
 
         Bdal.BaseConnection = con
         FillCombos()

@@ -11,6 +11,7 @@ Public Class FrmKala
   Dim WithOutPrice As Boolean = False
 
   Private Sub FrmKala_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    MonoGrid.NamedCombos(DgvKala)
 
     DataLayer.BaseConnection = AnbarGlobalConnection.con
 

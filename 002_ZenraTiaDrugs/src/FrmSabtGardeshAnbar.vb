@@ -34,6 +34,7 @@ Partial Public Class FrmSabtGardeshAnbar
         End Set
     End Property
     Private Sub FrmSabtGardeshAnbar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoGrid.NamedCombos(DgvDetails)
         NewCon.Open()
         bdal.BaseConnection = AnbarGlobalConnection.con
         ' AnbarMarkaziID stays 0 when no section is marked as both central warehouse and

@@ -33,6 +33,7 @@ Public Class FrmSrvDrugs
     ''' _FillComplete is set only after the fill, so code changes made while binding are ignored.
     ''' </summary>
     Private Sub frmServices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        MonoGrid.NamedCombos(DGVServices, DgvSecSrvSecs)
         _WorkByID.BaseConnection = con
         FillComboBasic()
         Me.TblServicesTA.Connection = con
