@@ -30,19 +30,16 @@ Public Class FrmCustomersTests
 End Class
 
 ''' <summary>
-''' Grid input as a user gives it. Mono's grid mishandles its new-row line (entering it adds two
-''' rows, and on an empty list it fails), so a new row goes into the grid's table as committing
-''' that line would; existing rows are typed into through the cell's editing control.
+''' Grid input as a user gives it: each value is typed into its cell through the cell's editing
+''' control and committed.
 ''' </summary>
 Public Module GridInput
-    ''' <summary>Adds a row with the given values (pairs of column name and value).</summary>
+    ''' <summary>Types the values (pairs of column name and value) into the grid's new row, its last.</summary>
     Public Sub AddRow(Grid As DataGridView, ParamArray ColumnValues() As Object)
-        Dim Table = CType(Grid.DataSource, DataTable)
-        Dim Row = Table.NewRow()
+        Dim Row = Grid.Rows.Count - 1
         For I = 0 To ColumnValues.Length - 1 Step 2
-            Row(Grid.Columns(CStr(ColumnValues(I))).DataPropertyName) = ColumnValues(I + 1)
+            TypeIn(Grid, CStr(ColumnValues(I)), ColumnValues(I + 1), Row)
         Next
-        Table.Rows.Add(Row)
     End Sub
 
     ''' <summary>Types Value into column Col of row Row and commits the row.</summary>

@@ -105,7 +105,7 @@ Public Class FrmSrvDrugsTests
     Public Sub AssignToOtherSectionsAndSave()
         SearchCode(6)
         Frm.btnOpenSetSrvSecs.PerformClick()
-        GridInput.AddRow(Frm.DgvSecSrvSecs, "SecIdOnSetSrvSecs", 2)
+        GridInput.AddRow(Frm.DgvSecSrvSecs, "SecIdOnSetSrvSecs", "انبار داروخانه")
         Frm.BtnSaveSetSrvSec.PerformClick()
         Assert.That(Db.Sql("SELECT SecID FROM TblSetSrvOnOtherSec WHERE SrvID = 6").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))), [Is].EqualTo({2}))
     End Sub

@@ -12,6 +12,7 @@ Public Class FrmCustomers
         DtCustomers.Clear()
         TaCustomers.Fill(DtCustomers)
         DgvCustomers.DataSource = DtCustomers
+        MonoGrid.BlankNewRow(DgvCustomers, TaCustomers)
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click

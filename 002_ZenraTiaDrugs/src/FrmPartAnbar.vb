@@ -6,6 +6,7 @@ Public Class FrmPartAnbar
     Private Sub FrmAnbar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TaPartAnbar.Fill(DtPartAnbar)
         DgvPartAnbar.DataSource = DtPartAnbar
+        MonoGrid.BlankNewRow(DgvPartAnbar, TaPartAnbar)
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnEdit_Click() Handles TorlaliaToolbar1.BtnEdit_Click

@@ -510,6 +510,7 @@ Public Class FrmSrvDrugs
         TaSetSrvSec.Fill(DtSetSrvSecs)
         DtSetSrvSecs.Columns("SrvID").DefaultValue = Val(tbSrvId.Text)
         DgvSecSrvSecs.DataSource = DtSetSrvSecs
+        MonoGrid.BlankNewRow(DgvSecSrvSecs, TaSetSrvSec)
     End Sub
     Private Sub BtnCancelSetSrvSecs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCancelSetSrvSecs.Click
         PanelSetSrvSecs.Visible = False

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Mends for Mono's DataGridView, whose combo columns fail where .NET's work. They act only on
-''' Mono.
+''' Mends for Mono's DataGridView, whose combo columns and new row fail where .NET's work. They act
+''' only on Mono.
 ''' </summary>
 Friend Module MonoGrid
     Private ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
@@ -53,4 +53,48 @@ Friend Module MonoGrid
             Combo.SelectedIndex = Combo.FindStringExact(CStr(InitialFormattedValue))
         End Sub
     End Class
+
+    ''' <summary>
+    ''' Mono's grid can't add a row to its table through its new row: entering it adds two or three
+    ''' blank rows, and a cell typed into it throws when left. On Mono the grid has no new row and its
+    ''' table ends with a blank row instead: a value typed into it makes it a row of the table and
+    ''' another blank row follows. Rows left blank are not saved by Adapter. Call after each fill.
+    ''' </summary>
+    Public Sub BlankNewRow(ByVal Grid As DataGridView, ByVal Adapter As SqlDataAdapter)
+        If Not OnMono Then Exit Sub
+        Grid.AllowUserToAddRows = False
+        ' Removing first keeps the handlers single when the form fills again.
+        RemoveHandler Grid.CellValueChanged, AddressOf AddBlankRow
+        AddHandler Grid.CellValueChanged, AddressOf AddBlankRow
+        RemoveHandler Adapter.RowUpdating, AddressOf SkipBlankRow
+        AddHandler Adapter.RowUpdating, AddressOf SkipBlankRow
+        Dim View = CType(Grid.DataSource, DataTable).DefaultView
+        RemoveHandler View.ListChanged, AddressOf PutBlankRowBack
+        AddHandler View.ListChanged, AddressOf PutBlankRowBack
+        AddBlankRow(View.Table)
+    End Sub
+
+    Private Sub AddBlankRow(ByVal sender As Object, ByVal e As EventArgs)
+        AddBlankRow(CType(CType(sender, DataGridView).DataSource, DataTable))
+    End Sub
+
+    ''' <summary>The Delete key takes the blank row away too: another takes its place.</summary>
+    Private Sub PutBlankRowBack(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = ComponentModel.ListChangedType.ItemDeleted Then AddBlankRow(CType(sender, DataView).Table)
+    End Sub
+
+    ''' <summary>Adds a blank row when the last row of the table is not blank.</summary>
+    Private Sub AddBlankRow(ByVal Table As DataTable)
+        Dim View = Table.DefaultView
+        If View.Count = 0 OrElse Not IsBlank(View(View.Count - 1).Row) Then Table.Rows.Add(Table.NewRow())
+    End Sub
+
+    Private Sub SkipBlankRow(ByVal sender As Object, ByVal e As SqlRowUpdatingEventArgs)
+        If e.StatementType = StatementType.Insert AndAlso IsBlank(e.Row) Then e.Status = UpdateStatus.SkipCurrentRow
+    End Sub
+
+    ''' <summary>True when every column of the row holds its default, as a new row does.</summary>
+    Private Function IsBlank(ByVal Row As DataRow) As Boolean
+        Return Row.Table.Columns.Cast(Of DataColumn)().All(Function(C) Row(C).Equals(C.DefaultValue))
+    End Function
 End Module
