@@ -68,10 +68,20 @@ Friend Module MonoGrid
         AddHandler Grid.CellValueChanged, AddressOf AddBlankRow
         RemoveHandler Adapter.RowUpdating, AddressOf SkipBlankRow
         AddHandler Adapter.RowUpdating, AddressOf SkipBlankRow
+        RemoveHandler Grid.ControlRemoved, AddressOf TakeFocusBack
+        AddHandler Grid.ControlRemoved, AddressOf TakeFocusBack
         Dim View = CType(Grid.DataSource, DataTable).DefaultView
         RemoveHandler View.ListChanged, AddressOf PutBlankRowBack
         AddHandler View.ListChanged, AddressOf PutBlankRowBack
         AddBlankRow(View.Table)
+    End Sub
+
+    ''' <summary>
+    ''' Esc in a cell makes Mono's grid remove the editing box that has the keyboard, and no key
+    ''' reaches the form after it: the grid takes the keyboard back.
+    ''' </summary>
+    Private Sub TakeFocusBack(ByVal sender As Object, ByVal e As ControlEventArgs)
+        If e.Control.Focused Then CType(sender, Control).Focus()
     End Sub
 
     Private Sub AddBlankRow(ByVal sender As Object, ByVal e As EventArgs)
