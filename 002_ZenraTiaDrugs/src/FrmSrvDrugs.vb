@@ -33,6 +33,7 @@ Public Class FrmSrvDrugs
     ''' _FillComplete is set only after the fill, so code changes made while binding are ignored.
     ''' </summary>
     Private Sub frmServices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        MonoGrid.NamedCombos(DGVServices, DgvSecSrvSecs)
         _WorkByID.BaseConnection = con
         ' Mono's binding can't put a NULL bit in a check box, as a new row holds; .NET shows it unchecked.
         For Each Chk In {ChkMojoodi, CHBDeleteSrv, ChkDrugIsHospitaly, ChkDrugIsTarkibi}
@@ -523,6 +524,7 @@ Public Class FrmSrvDrugs
         TaSetSrvSec.Fill(DtSetSrvSecs)
         DtSetSrvSecs.Columns("SrvID").DefaultValue = Val(tbSrvId.Text)
         DgvSecSrvSecs.DataSource = DtSetSrvSecs
+        MonoGrid.BlankNewRow(DgvSecSrvSecs, TaSetSrvSec)
     End Sub
     Private Sub BtnCancelSetSrvSecs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCancelSetSrvSecs.Click
         PanelSetSrvSecs.Visible = False
