@@ -194,6 +194,20 @@ Public Class FrmSabtGardeshAnbarTests
     End Sub
 
     <Test>
+    Public Sub ToolbarNavigatorShowsAndStepsVouchers()
+        Receipt(1, "1403/01/01", 1, 2, 100)
+        Receipt(2, "1403/01/02", 2, 3, 50)
+        Receipt(3, "1403/01/03", 1, 1, 100)
+        Open(GT.VoroodKala)
+        Dim Nav = Ctl(Of Control)(F.TorlaliaToolbar1, "Navigator")
+        Assert.That(F.TorlaliaToolbar1.ClientRectangle.Contains(F.TorlaliaToolbar1.RectangleToClient(Nav.RectangleToScreen(Nav.ClientRectangle))), [Is].True, "navigator within the toolbar's visible row")
+        Click("Nprev")
+        Assert.That({F.txtSanadID.Text, F.txtFactorDate.Text, Lines().Rows(0)("KalaId").ToString}, [Is].EqualTo({"2", "1403/01/02", "2"}))
+        Click("Nnext")
+        Assert.That({F.txtSanadID.Text, F.txtFactorDate.Text, Lines().Rows(0)("KalaId").ToString}, [Is].EqualTo({"3", "1403/01/03", "1"}))
+    End Sub
+
+    <Test>
     Public Sub UserDeniedSlot2SeesNoDeleteOnReceipts()
         Db.Sql("Update TblUsers Set UsPermAnbar='01' Where UserID=1")
         Open(GT.VoroodKala)
