@@ -283,7 +283,7 @@ Public Class FrmSrvDrugs
 
 
             ' Mono's EndEdit doesn't first write the bound boxes into the row, as .NET's does (passing over
-            ' a value that doesn't convert, such as an empty number).
+            ' a value that doesn't convert).
             For Each B As Binding In TblServicesBind.CurrencyManager.Bindings
                 Try : B.WriteValue() : Catch : End Try
             Next
