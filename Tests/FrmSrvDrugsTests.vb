@@ -11,6 +11,7 @@ Public Class FrmSrvDrugsTests
         Db.Fresh()
         ' The bound flags hold values, as in rows the form saves (Mono's binding can't show NULL in a check box).
         Db.Sql("INSERT INTO TblServices (SrvID, SrvPazCode, SrvName, SectionId, MojoodiAnbar, Deleted, DrugIsTarkibi, DrugIsHospitaly) VALUES (5, '5', 'Aspirin', 1, 0, 0, 0, 0), (10004, '10004', 'Amoxicillin', 2, 0, 0, 0, 0), (6, '6', 'Brufen', 1, 0, 0, 0, 0)")
+        Db.Sql("UPDATE TblServices SET DrugTypeCategoryID = 3 WHERE SrvID = 6")
         Frm = New ZenraTiaDrugs.FrmSrvDrugs()
         Frm.Show()
         Application.DoEvents()
@@ -96,6 +97,16 @@ Public Class FrmSrvDrugsTests
         Frm.txtSrvPazCode.Text = "B400"
         Click("btnOk")
         Assert.That(Drug(6).Rows(0).ItemArray, [Is].EqualTo({"B400", "Brufen 400", 1}))
+    End Sub
+
+    <Test>
+    Public Sub ShowsTheStoredFormAndEditStoresAnother()
+        SearchCode(6)
+        Assert.That(Frm.CmbDrugTypeCategoryID.Text, [Is].EqualTo("شربت"))
+        Click("btnEdit")
+        Frm.CmbDrugTypeCategoryID.SelectedValue = CByte(4)
+        Click("btnOk")
+        Assert.That(Db.Sql("SELECT DrugTypeCategoryID FROM TblServices WHERE SrvID = 6").Rows(0)(0), [Is].EqualTo(4))
     End Sub
 
     <Test>

@@ -145,7 +145,7 @@ Namespace DS_ServicesTableAdapters
             tableMapping.ColumnMappings.Add("HaveFormula", "HaveFormula")
             tableMapping.ColumnMappings.Add("ZaribK", "ZaribK")
             tableMapping.ColumnMappings.Add("IsDentalLabSrv", "IsDentalLabSrv")
-            tableMapping.ColumnMappings.Add("DrugTypeCategoryID", "DrugTypeCategoryID1")
+            tableMapping.ColumnMappings.Add("DrugTypeCategoryID", "DrugTypeCategoryID")
             tableMapping.ColumnMappings.Add("TedadDarkhasti", "TedadDarkhasti")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand
