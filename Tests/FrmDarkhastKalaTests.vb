@@ -62,8 +62,11 @@ Public Class FrmDarkhastKalaTests
         Dialogs.Answer(DialogResult.OK)
         Frm.BtnSaveHeader.PerformClick()
         Assert.That(Frm.Dgv.Rows.Cast(Of DataGridViewRow)().Select(Function(R) R.Cells("KalaId").Value), [Is].EqualTo({10001}))
-        AddLine(10003, "5")
         AddLine(10001, "7")
+        AddLine(10003, "5")
+        ' A quantity with no drug chosen after a line is added adds or changes no line.
+        Frm.txtTedad.Text = "9"
+        Frm.BtnAdd.PerformClick()
         Click("btnOk")
         Assert.That(Lines(), [Is].EqualTo("10001/7/7 10003/5/5"))
         Assert.That(Rows("Select DarkhastId, Datedarkhast, UserId, UserIDTaeed, AnbarId From TblAnbarDarkhastHeader"), [Is].EqualTo("1/1403/01/15/1/0/2"))

@@ -146,6 +146,21 @@ Public Class FrmSabtGardeshAnbarTests
     End Sub
 
     <Test>
+    Public Sub NewIssueWithoutAStoreIsRefusedAfterAVoucherWasShown()
+        ' The voucher shown names the second store of the list.
+        Db.Sql("Insert Into TblSection (SecID, SecName, AnbarSec, IsAnbarMarkazi) Values (3, 'انبار اورژانس', 1, 0);" &
+               "Insert Into TblAnbarGardeshHeader (SanadID, AnbarID, AnbarIDDestination, FactorNo, FactorDate, GardeshType) Values (1, 1, 2, 1, '1403/01/10', 2)")
+        Open(GT.KhoroojKala)
+        Click("btnNewPaz")
+        F.txtFactorDate.Text = "1403/01/12"
+        F.txtFactorNo.Text = "2"
+        Dialogs.Answer(DialogResult.OK)
+        Click("btnOk")
+        Assert.That(Dialogs.Shown.Single(), Does.Contain("وارد کردن انبار الزامی است"))
+        Assert.That(Db.Sql("Select * From TblAnbarGardeshHeader").Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
     Public Sub FirstVoucherKeepsItsLinesAfterOkAndItsTotalAfterAnEdit()
         Open(GT.VoroodKala)
         NewVoucher()

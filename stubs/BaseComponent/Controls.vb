@@ -344,23 +344,26 @@ Public Class TorlaliaCombo
 
     ''' <summary>
     ''' Selects the item whose value equals the given one converted to the item value's type, as the
-    ''' .NET ComboBox does for a DataTable list (Mono's compares the types as well).
+    ''' .NET ComboBox does for a DataTable list (Mono's compares the types as well); a value no item
+    ''' has selects no item, as on .NET (Mono's selects the first).
     ''' </summary>
     Public Shadows Property SelectedValue As Object
         Get
             Return MyBase.SelectedValue
         End Get
         Set(value As Object)
+            Dim Found As Boolean
             If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso ValueMember <> "" Then
                 For Each Item In Items
                     Dim V = FilterItemOnProperty(Item, ValueMember)
                     Try
-                        If V IsNot Nothing AndAlso Not IsDBNull(V) AndAlso V.Equals(Convert.ChangeType(value, V.GetType())) Then value = V : Exit For
+                        If V IsNot Nothing AndAlso Not IsDBNull(V) AndAlso V.Equals(Convert.ChangeType(value, V.GetType())) Then value = V : Found = True : Exit For
                     Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
                     End Try
                 Next
             End If
             MyBase.SelectedValue = value
+            If Not Found AndAlso DataSource IsNot Nothing Then SelectedIndex = -1
         End Set
     End Property
 
