@@ -157,10 +157,11 @@ Public Module SqlTranslator
 
     ''' <summary>
     ''' One statement in SQLite's words: no dbo. prefix, ISNULL as IFNULL, 'True'/'False' as 1/0, + between text
-    ''' operands as ||, IDENTITY columns as INTEGER (SQLite's rowid). Variables become parameters, added to used.
+    ''' operands as ||, IDENTITY columns as INTEGER (SQLite's rowid) whose PRIMARY KEY is AUTOINCREMENT, so that, as
+    ''' on SQL Server, a deleted row's value is never handed out again. Variables become parameters, added to used.
     ''' </summary>
     Public Function Translate(source As IEnumerable(Of Token), vars As IDictionary(Of String, Object), used As List(Of String)) As String
-        Dim src = source.ToList(), t As New List(Of Token)
+        Dim src = source.ToList(), t As New List(Of Token), identity As Boolean
         For i = 0 To src.Count - 1
             If src(i).IsIdentifier AndAlso src(i).Text.Equals("dbo", StringComparison.OrdinalIgnoreCase) AndAlso i + 1 < src.Count AndAlso src(i + 1).IsSym(".") Then
                 i += 1
@@ -172,8 +173,10 @@ Public Module SqlTranslator
                 End If
                 t(t.Count - 1) = New Token(TokenKind.Word, "INTEGER")
                 i = src.FindIndex(i, Function(x) x.IsSym(")"))
+                identity = True
             Else
                 t.Add(src(i))
+                If identity AndAlso src(i).IsWord("KEY") Then t.Add(New Token(TokenKind.Word, "AUTOINCREMENT")) : identity = False
             End If
         Next
         Dim tables = t.Where(Function(x) x.IsIdentifier AndAlso Session.Tables.ContainsKey(x.Text)).Select(Function(x) x.Text).ToList()
