@@ -27,6 +27,20 @@ Public Class FrmCustomersTests
         Assert.That(Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), [Is].EqualTo({"Darou Pakhsh|021-555|True|False", "Pars Darou|||True"}))
         Assert.That(Frm.TorlaliaToolbar1.ToolbarMode, [Is].EqualTo(BaseComponent.TorlaliaToolbar.Mode.Move))
     End Sub
+
+    <Test>
+    Public Sub ChangeInTheCurrentRowThenAClickOnOkSaves()
+        Dim Ok = Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk")
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
+        Frm.DgvCustomers.Focus()
+        Frm.DgvCustomers.CurrentCell = Frm.DgvCustomers.Rows(0).Cells("CustomerName")
+        Frm.DgvCustomers.BeginEdit(True)
+        Frm.DgvCustomers.EditingControl.Text = "Darou Pakhsh Co"
+        ' A click gives the button the focus before it clicks.
+        Ok.Focus()
+        Ok.PerformClick()
+        Assert.That(Db.Sql("SELECT CustomerName FROM TblAnbarCustomer").Rows(0)(0), [Is].EqualTo("Darou Pakhsh Co"))
+    End Sub
 End Class
 
 ''' <summary>

@@ -70,6 +70,8 @@ Friend Module MonoGrid
         AddHandler Adapter.RowUpdating, AddressOf SkipBlankRow
         RemoveHandler Grid.ControlRemoved, AddressOf TakeFocusBack
         AddHandler Grid.ControlRemoved, AddressOf TakeFocusBack
+        RemoveHandler Grid.Leave, AddressOf EndRowEdit
+        AddHandler Grid.Leave, AddressOf EndRowEdit
         Dim View = CType(Grid.DataSource, DataTable).DefaultView
         RemoveHandler View.ListChanged, AddressOf PutBlankRowBack
         AddHandler View.ListChanged, AddressOf PutBlankRowBack
@@ -82,6 +84,15 @@ Friend Module MonoGrid
     ''' </summary>
     Private Sub TakeFocusBack(ByVal sender As Object, ByVal e As ControlEventArgs)
         If e.Control.Focused Then CType(sender, Control).Focus()
+    End Sub
+
+    ''' <summary>
+    ''' .NET's grid ends the current row's edit when it loses the focus, so the toolbar's OK saves the
+    ''' row; Mono's commits the cell but leaves the row in edit, and the adapter doesn't see it.
+    ''' </summary>
+    Private Sub EndRowEdit(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Grid = CType(sender, DataGridView)
+        Grid.BindingContext(Grid.DataSource, Grid.DataMember).EndCurrentEdit()
     End Sub
 
     Private Sub AddBlankRow(ByVal sender As Object, ByVal e As EventArgs)
