@@ -59,6 +59,7 @@ Public Class FrmDarkhastKalaTests
         Open()
         Click("btnNewPaz")
         Frm.CmbAnbarId.SelectedIndex = 0
+        Assert.That(Frm.CmbKala.Text, [Is].Empty)
         Dialogs.Answer(DialogResult.OK)
         Frm.BtnSaveHeader.PerformClick()
         Assert.That(Frm.Dgv.Rows.Cast(Of DataGridViewRow)().Select(Function(R) R.Cells("KalaId").Value), [Is].EqualTo({10001}))

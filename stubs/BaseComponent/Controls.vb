@@ -345,7 +345,7 @@ Public Class TorlaliaCombo
     ''' <summary>
     ''' Selects the item whose value equals the given one converted to the item value's type, as the
     ''' .NET ComboBox does for a DataTable list (Mono's compares the types as well); a value no item
-    ''' has selects no item, as on .NET (Mono's selects the first).
+    ''' has selects no item and shows no text, as on .NET (Mono's selects the first, or keeps its text).
     ''' </summary>
     Public Shadows Property SelectedValue As Object
         Get
@@ -363,7 +363,7 @@ Public Class TorlaliaCombo
                 Next
             End If
             MyBase.SelectedValue = value
-            If Not Found AndAlso DataSource IsNot Nothing Then SelectedIndex = -1
+            If Not Found AndAlso DataSource IsNot Nothing Then SelectedIndex = -1 : Text = ""
         End Set
     End Property
 
