@@ -117,5 +117,9 @@ Public Class FrmReportTests
         Frm.BtnRptMojoodiAlarm.PerformClick()
         Assert.That(Rows("KalaId", "KalaName", "AlarmTedad", "Movjoodi"), [Is].EquivalentTo({"1 آسپرین 20 11", "2 پنی سیلین 5 5", "3 ویتامین ث 3 0"}))
         Assert.That(Param("FarsiDate"), [Is].EqualTo("1403/01/15"))
+        Frm.CmbKala.SelectedValue = 1
+        Frm.txtFactorDateEnd.Text = "1403/01/10"
+        Frm.BtnRptMojoodiAlarm.PerformClick()
+        Assert.That(Rows("KalaId", "KalaName", "AlarmTedad", "Movjoodi"), [Is].EqualTo({"1 آسپرین 20 15"}))
     End Sub
 End Class

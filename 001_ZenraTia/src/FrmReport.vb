@@ -136,10 +136,10 @@ Public Class FrmReport
         DtRpt.Clear()
         CrvAnbar.ReportSource = Nothing
         TaRpt = New SqlDataAdapter(" SELECT      Anbar, KalaName, Sum(Tedad) As Movjoodi " &
-                                    " FROM         (SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad " &
+                                    " FROM         (SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad, UserID " &
                                     "                         FROM         dbo.ViewAnbarAsnadKhorooji " &
                                     "                         UNION ALL " &
-                                    "                         SELECT     FactorDate, AnbarIDDestination AS AnbarID, AnbarDestination AS Anbar,KalaID, KalaName, Tedad " &
+                                    "                         SELECT     FactorDate, AnbarIDDestination AS AnbarID, AnbarDestination AS Anbar,KalaID, KalaName, Tedad, UserID " &
                                     "                         FROM         dbo.ViewAnbarAsnadVoroodi) AS T " & IIf(WhereStr <> "", " Where " + WhereStr, "") &
                                     " GROUP BY Anbar, KalaName Order By KalaName ", AnbarGlobalConnection.Con)
         AddDateParameters()
@@ -219,16 +219,16 @@ BtnRptAsnadVorood.Click, BtnRptAsnadKhorooj.Click, BtnRptGardeshAnbar.Click
             WhereStr = WhereStr & IIf(WhereStr = "", " KalaID=" & Val(CmbKala.SelectedValue), " And KalaID=" & Val(CmbKala.SelectedValue))
         End If
         If Val(CmbUser.SelectedValue) <> 0 Then
-            WhereStr = WhereStr & IIf(WhereStr = "", " UserID=" & Val(CmbUser.SelectedValue), " And ViewAnbarGardesh.UserID=" & Val(CmbUser.SelectedValue))
+            WhereStr = WhereStr & IIf(WhereStr = "", " UserID=" & Val(CmbUser.SelectedValue), " And UserID=" & Val(CmbUser.SelectedValue))
         End If
 
         DtRpt.Clear()
         CrvAnbar.ReportSource = Nothing
         TaRpt = New SqlDataAdapter(" SELECT      Anbar, KalaName, Sum(Tedad) As Movjoodi " &
-                                   " FROM         (SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad " &
+                                   " FROM         (SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad, UserID " &
                                    "                         FROM         dbo.ViewAnbarAsnadKhorooji " &
                                    "                         UNION ALL " &
-                                   "                         SELECT     FactorDate, AnbarIDDestination AS AnbarID, AnbarDestination AS Anbar,KalaID, KalaName, Tedad " &
+                                   "                         SELECT     FactorDate, AnbarIDDestination AS AnbarID, AnbarDestination AS Anbar,KalaID, KalaName, Tedad, UserID " &
                                    "                         FROM         dbo.ViewAnbarAsnadVoroodi) AS T " & IIf(WhereStr <> "", " Where " + WhereStr, "") &
                                    " GROUP BY Anbar, KalaName Order By KalaName ", AnbarGlobalConnection.Con)
         AddDateParameters()
@@ -326,9 +326,9 @@ BtnRptAsnadVorood.Click, BtnRptAsnadKhorooj.Click, BtnRptGardeshAnbar.Click
             " select AlarmTedad,0 as Movjoodi,srvid as KalaId,SrvName as KalaName From tblservices where sectionid in (select secid from tblsection where anbarsec='true') " &
             " union all " &
             " SELECT     0 As AlarmTedad,SUM(dbo.ViewAnbarGardesh.Tedad) AS Movjoodi, dbo.ViewAnbarGardesh.KalaId, dbo.ViewAnbarGardesh.KalaName   " &
-            " FROM         dbo.ViewAnbarGardesh   " &
+            " FROM         dbo.ViewAnbarGardesh   " & IIf(WhereStr <> "", " Where " + WhereStr, "") &
             "  GROUP BY dbo.ViewAnbarGardesh.KalaId, dbo.ViewAnbarGardesh.KalaName ) as t " &
-            IIf(WhereStr <> "", " Where " + WhereStr, "") & "  group by kalaid,kalaname ", AnbarGlobalConnection.Con)
+            IIf(Val(CmbKala.SelectedValue) <> 0, " Where KalaId=" & Val(CmbKala.SelectedValue), "") & "  group by kalaid,kalaname ", AnbarGlobalConnection.Con)
         AddDateParameters()
         TaRpt.Fill(DtRpt)
 

@@ -6,6 +6,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
     ''' A report without a layout: keeps the rows and parameter values it receives, for the viewer to show.
     ''' </summary>
     Public Class ReportDocument
+        Inherits System.ComponentModel.Component
 
         ''' <summary>The table last given to SetDataSource; Nothing until then.</summary>
         Public ReadOnly Property DataSource As DataTable
@@ -22,6 +23,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Public Sub SetParameterValue(ByVal name As String, ByVal value As Object)
             ParameterValues(name) = value
+        End Sub
+
+        ''' <summary>Lets go of the table and parameter values; the viewer shows nothing of it after this.</summary>
+        Public Sub Close()
+            _DataSource = Nothing
+            ParameterValues.Clear()
         End Sub
     End Class
 End Namespace
