@@ -261,6 +261,9 @@ Public Class FrmSabtGardeshAnbar
     End Sub
     Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
         AnbarGardeshBind.CancelEdit()
+        DgvDetails.CancelEdit()
+        DtGardeshDetails.RejectChanges()
+        FillControls()
         DtKala1.DefaultView.RowFilter = ""
         TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.view
         DgvDetails.ReadOnly = True
