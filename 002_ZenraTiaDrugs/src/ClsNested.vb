@@ -100,11 +100,12 @@ Module ClsNested
         '-----------------------------------
         Try
             ' Max over an empty table is NULL, which ToString turns into "", so Val gives 0 and
-            ' the result is 1. If the query throws, the error is dropped and the function returns
-            ' 0.
+            ' the result is 1. If the query throws, the connection is closed and the error is
+            ' passed on to the caller.
             GetMaxID = CInt(Val(CmdMaxID.ExecuteScalar.ToString)) + 1
         Catch ex As Exception
-
+            con.Close()
+            Throw
         End Try
         con.Close()
 
@@ -621,6 +622,7 @@ Module ClsNested
             Dim SMTPAuth As New NetworkCredential("SMTP_USER", "SMTP_PASSWORD")
             smtpClient.Credentials = SMTPAuth
             smtpClient.Send(mail)
+            SendEMail = True
 
         Catch ex As Exception
 
@@ -650,8 +652,13 @@ Module ClsNested
 
         Dim Chms() As Char
         Chms = nationalCode.ToCharArray()
-        ' Any non-digit character makes Convert.ToInt32 throw here, because only the length has
-        ' been checked so far.
+        For Each ch As Char In Chms
+            If ch < "0"c Or ch > "9"c Then
+                Msg.Show("کد ملی وارد شده معتبر نیست", Msg.MsgType.OkOnly, "پیام سیستم", Msg.MsgPicture.Information, True)
+                Return False
+            End If
+        Next
+        ' Only the digits 0 to 9 reach this point, so Convert.ToInt32 does not throw here.
         Dim num0 As Integer = Convert.ToInt32(Chms(0).ToString()) * 10
         Dim num2 As Integer = Convert.ToInt32(Chms(1).ToString()) * 9
         Dim num3 As Integer = Convert.ToInt32(Chms(2).ToString()) * 8
@@ -715,6 +722,8 @@ Module ClsNested
         If Num.ToString.Length > 3 Then
             Digit = Format(Num.ToString.Replace(",", ""), "")
             Strnow = FormatNumber(Val(Digit), 0)
+        Else
+            Strnow = Num
         End If
         If Nig Then
             Strnow = Strnow & "-"
