@@ -38,7 +38,9 @@ Public Class Cls_CheckBox2String
                 chkbx = Contanor.Controls(i)
                 ' j counts checkboxes only, so positions match GetCheckBoxString. A space reads as
                 ' unchecked.
-                chkbx.Checked = IIf(Mid(StrChecked, j + 1, 1) = " ", 0, Mid(StrChecked, j + 1, 1))
+                If j < Len(StrChecked) Then
+                    chkbx.Checked = IIf(Mid(StrChecked, j + 1, 1) = " ", 0, Mid(StrChecked, j + 1, 1))
+                End If
                 j += 1
 
             End If
@@ -57,7 +59,9 @@ Public Class Cls_CheckBox2String
             If Contanor.Controls(i).GetType = GetType(CheckBox) Then
 
                 chkbx = Contanor.Controls(i)
-                chkbx.Checked = IIf(Mid(StrChecked, j + 1, 1) = " ", 0, Mid(StrChecked, j + 1, 1))
+                If j < Len(StrChecked) Then
+                    chkbx.Checked = IIf(Mid(StrChecked, j + 1, 1) = " ", 0, Mid(StrChecked, j + 1, 1))
+                End If
                 j += 1
 
             End If
