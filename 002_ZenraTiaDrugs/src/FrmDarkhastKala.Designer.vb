@@ -549,7 +549,7 @@ Partial Class FrmDarkhastKala
         'txtTedad
         '
         Me.txtTedad.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtTedad.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.txtTedad.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.None
         Me.txtTedad.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
         Me.txtTedad.DefaultLanguage = BaseComponent.TorlaliaTextBox.DefaultLan.Arabic
         Me.txtTedad.LanguageChangeKey = System.Windows.Forms.Keys.F12
