@@ -92,7 +92,7 @@ Public Class FrmKala
     ' Val reads blank or non-numeric fields as 0, so a non-positive id is refused.
     If Val(txtKalaId.Text) > 0 And txtKalaName.Text <> "" Then
       DataLayer.RunInsertQuery("INSERT INTO [dbo].[TblAnbarKala]  " & _
-       "([KalaID],[AnbarId],[KalaName],[AlarmTedad],[GheymatKharidOnUnit],PercentAddForSale,[GheymatForooshOnUnit])  " & _
+       "([KalaID],[KalaName],[AlarmTedad],[GheymatKharidOnUnit],PercentAddForSale,[GheymatForooshOnUnit])  " & _
        "VALUES(" & Val(txtKalaId.Text) & ",'" & txtKalaName.Text.Replace("'", "''") & "'," & Val(txtAlarmTedad.Text) & "," & Val(txtGheymatKharidOnUnit.Text) & "," & Val(txtPercentAddForSale.Text) & "," & Val(txtGheymatForooshOnUnit.Text) & ")")
       FillDgv()
       EmptyCtl()
