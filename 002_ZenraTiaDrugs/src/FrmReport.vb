@@ -87,6 +87,18 @@ Public Class FrmReport
         Cmd.Parameters.AddWithValue("@DateSabtSt", txtDateSabtSt.Text)
         Cmd.Parameters.AddWithValue("@DateSabtEnd", txtDateSabtEnd.Text)
     End Sub
+    ''' <summary>
+    ''' Takes the current report off the viewer and closes it, so its report engine job is freed.
+    ''' </summary>
+    Private Sub ReleaseReport()
+        Dim OldRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = _
+            TryCast(CrvAnbar.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        CrvAnbar.ReportSource = Nothing
+        If OldRpt IsNot Nothing Then
+            OldRpt.Close()
+            OldRpt.Dispose()
+        End If
+    End Sub
     Private Sub SetWhereString()
         WhereStr = ""
         FarsiStr = ""
@@ -146,7 +158,7 @@ Public Class FrmReport
              " UserID=" & Val(CmbUser.SelectedValue), " And UserID=" & Val(CmbUser.SelectedValue))
 
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlClient.SqlDataAdapter(" SELECT      Anbar, KalaName, Sum(Tedad) As Movjoodi  FROM         " & _
                                             "(SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad, UserID  " & _
                                             "       FROM         dbo.ViewAnbarAsnadKhorooji                         UNION ALL  " & _
@@ -171,7 +183,7 @@ Public Class FrmReport
         ' WhereSumStr carries only the type and item conditions, and is used only for the
         ' item-level total.
         Dim WhereSumStr As String = ""
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         If sender.name = "BtnRptAsnadVorood" Then
             If WhereStr = "" Then WhereStr = "GardeshType=1" Else WhereStr &= " And GardeshType=1"
             WhereSumStr = "GardeshType=1"
@@ -188,7 +200,7 @@ Public Class FrmReport
                 FarsiStr &= " نام انبار: " & CmbAnbar.Text
             End If
         End If
-        If Val(CmbKala.SelectedValue) > 0 Then WhereSumStr &= " And KalaID=" & Val(CmbKala.SelectedValue)
+        If Val(CmbKala.SelectedValue) > 0 Then WhereSumStr &= IIf(WhereSumStr = "", "", " And ") & "KalaID=" & Val(CmbKala.SelectedValue)
         DtRpt.Clear()
         TaRpt = New SqlClient.SqlDataAdapter( _
        "SELECT     dbo.ViewAnbarGardesh.FactorDate, dbo.ViewAnbarGardesh.FactorNo, dbo.ViewAnbarGardesh.GardeshType, dbo.ViewAnbarGardesh.Tedad," & _
@@ -227,7 +239,8 @@ Public Class FrmReport
     ''' Example: sales 1000 and receipts 400 give Mande 600.
     ''' </summary>
     Private Sub btnAmalkardOnOneView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmalkardOnOneView.Click
-        DtRpt.Clear()
+        ReleaseReport()
+        DtRpt.Reset()
         Dim col1 As New DataColumn("Daryafti")
         Dim col2 As New DataColumn("foroosh")
         Dim col3 As New DataColumn("Mande")
@@ -279,6 +292,7 @@ Public Class FrmReport
     ''' halves. Example: sales 5000 and purchases 3200 give Sood 1800 in a single row.
     ''' </summary>
     Private Sub BtnSoodAnbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSoodAnbar.Click
+        ReleaseReport()
         DtRpt.Clear()
         SetWhereString()
         Dim TaSood As New SqlClient.SqlDataAdapter(" select sum(t.foroosh) as SForoosh,sum(t.kharid) As SKharid, sum(t.foroosh)  - sum(t.kharid) as Sood from" & _
@@ -327,7 +341,7 @@ Public Class FrmReport
             End If
         End If
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlClient.SqlDataAdapter("select sum(Movjoodi) As Movjoodi, isnull(Sum(Vorood) ,0) As Vorood, " & _
                                             "isnull(Sum (Khorooj),0) as Khorooj,KalaID,KalaName,sum(GheymatKolVorood) As GheymatKolVorood," & _
                                             "Sum(GheymatKolKhorooj) As GheymatKolKhorooj" & _
@@ -361,7 +375,7 @@ Public Class FrmReport
         If Val(CmbUser.SelectedValue) <> 0 Then WhereStr &= IIf(WhereStr = "", " ViewAnbarGardesh.UserID=" & Val(CmbUser.SelectedValue), " And ViewAnbarGardesh.UserID=" & Val(CmbUser.SelectedValue))
 
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlClient.SqlDataAdapter("SELECT     SUM(dbo.ViewAnbarGardesh.Tedad) AS Movjoodi, dbo.ViewAnbarGardesh.KalaId, dbo.ViewAnbarGardesh.KalaName " & _
                                             " FROM         dbo.ViewAnbarGardesh  " & _
                        IIf(WhereStr <> "", " Where " & WhereStr, "") & " GROUP BY dbo.ViewAnbarGardesh.KalaId, dbo.ViewAnbarGardesh.KalaName Order By dbo.ViewAnbarGardesh.KalaName ", AnbarGlobalConnection.con)
@@ -387,7 +401,7 @@ Public Class FrmReport
             End If
         End If
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlClient.SqlDataAdapter( _
        "SELECT     dbo.ViewAnbarGardesh.FactorDate, dbo.ViewAnbarGardesh.FactorNo, dbo.ViewAnbarGardesh.GardeshType, dbo.ViewAnbarGardesh.Tedad," & _
                      "                      dbo.ViewAnbarGardesh.GheymatKol, dbo.ViewAnbarGardesh.GheymatVahed, dbo.ViewAnbarGardesh.KalaName, dbo.ViewAnbarGardesh.UserName, dbo.ViewAnbarGardesh.CustomerName As Name," & _
@@ -415,14 +429,15 @@ Public Class FrmReport
         If Val(CmbUser.SelectedValue) <> 0 Then WhereStr &= IIf(WhereStr = "", " ViewAnbarGardesh.UserID=" & Val(CmbUser.SelectedValue), " And ViewAnbarGardesh.UserID=" & Val(CmbUser.SelectedValue))
 
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlClient.SqlDataAdapter(" select sum(AlarmTedad) as AlarmTedad,sum(Movjoodi) As Movjoodi,KalaId,KalaName from ( " & _
                     " select AlarmTedad,0 as Movjoodi,srvid as KalaId,SrvName as KalaName From tblservices where sectionid in (select secid from tblsection where anbarsec='true') " & _
                     " union all " & _
                     " SELECT     0 As AlarmTedad,SUM(dbo.ViewAnbarGardesh.Tedad) AS Movjoodi, dbo.ViewAnbarGardesh.KalaId, dbo.ViewAnbarGardesh.KalaName " & _
                     "   FROM         dbo.ViewAnbarGardesh  " & _
+                    IIf(WhereStr <> "", " Where " & WhereStr, "") & _
                     "   GROUP BY dbo.ViewAnbarGardesh.KalaId, dbo.ViewAnbarGardesh.KalaName ) as t " & _
-           IIf(WhereStr <> "", " Where " & WhereStr, "") & "  group by kalaid,kalaname ", AnbarGlobalConnection.con)
+           IIf(Val(CmbKala.SelectedValue) <> 0, " Where KalaId=" & Val(CmbKala.SelectedValue), "") & "  group by kalaid,kalaname ", AnbarGlobalConnection.con)
         AddDateParameters(TaRpt.SelectCommand)
         TaRpt.Fill(DtRpt)
         Dim Rpt As New RptMojoodiAlarm1
