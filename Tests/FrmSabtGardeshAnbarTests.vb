@@ -211,6 +211,11 @@ Public Class FrmSabtGardeshAnbarTests
         Assert.That({F.txtSanadID.Text, F.txtFactorDate.Text, Lines().Rows(0)("KalaId").ToString}, [Is].EqualTo({"2", "1403/01/02", "2"}), "the found voucher is shown")
         F.BtnSearch.PerformClick()
         Assert.That({B.Count.ToString, F.BtnSearch.Text}, [Is].EqualTo({"3", "جستجو"}))
+        F.txtSanandNoSearch.Text = ""
+        F.txtFactorDateStSearch.Text = "1403/01/02"
+        F.txtFactorDateEndSearch.Text = "1403/01/02"
+        F.BtnSearch.PerformClick()
+        Assert.That({B.Count.ToString, F.txtSanadID.Text}, [Is].EqualTo({"1", "2"}), "a one-day range finds that day's voucher")
     End Sub
 
     <Test>

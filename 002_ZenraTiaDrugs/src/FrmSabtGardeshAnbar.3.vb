@@ -34,18 +34,18 @@ Partial Public Class FrmSabtGardeshAnbar
             If txtSanandNoSearch.Text <> "" Then Filter = "SanadID=" & Val(txtSanandNoSearch.Text)
             If txtFactorDateStSearch.Text <> "" Then
                 If Filter = "" Then
-                    ' Dates are compared as text with strict bounds, so documents on the start or
-                    ' end date are left out.
-                    Filter = "FactorDate>'" & txtFactorDateStSearch.Text & "'"
+                    ' Dates are compared as text with inclusive bounds, so documents on the start
+                    ' or end date are included.
+                    Filter = "FactorDate>='" & txtFactorDateStSearch.Text & "'"
                 Else
-                    Filter &= " And FactorDate>'" & txtFactorDateStSearch.Text & "'"
+                    Filter &= " And FactorDate>='" & txtFactorDateStSearch.Text & "'"
                 End If
             End If
             If txtFactorDateEndSearch.Text <> "" Then
                 If Filter = "" Then
-                    Filter = "FactorDate<'" & txtFactorDateEndSearch.Text & "'"
+                    Filter = "FactorDate<='" & txtFactorDateEndSearch.Text & "'"
                 Else
-                    Filter &= " And FactorDate<'" & txtFactorDateEndSearch.Text & "'"
+                    Filter &= " And FactorDate<='" & txtFactorDateEndSearch.Text & "'"
                 End If
             End If
 
@@ -144,10 +144,10 @@ Partial Public Class FrmSabtGardeshAnbar
 
             If TediadKol = 0 Or GheymatKol = 0 Then Exit Sub
 
-            ' The backslash is integer division, so the average is truncated before rounding: 1050
-            ' over 4 units gives 262. With PercentAddForSale 10 the unit price becomes round(262 +
+            ' The average is rounded to a whole number: 1050 over 4 units gives 262.5, which rounds
+            ' to 262. With PercentAddForSale 10 the unit price becomes round(262 +
             ' 26.2) = 288.
-            GheymatKol = Math.Abs(Math.Round(GheymatKol \ TediadKol, 0))
+            GheymatKol = Math.Abs(Math.Round(GheymatKol / TediadKol, 0))
 
             If PercentAddForSale <> 0 Then
                 txtGheymatVahed.Text = Math.Round(GheymatKol + GheymatKol * PercentAddForSale / 100, 0)
