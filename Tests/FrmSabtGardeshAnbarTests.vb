@@ -234,16 +234,18 @@ Public Class FrmSabtGardeshAnbarTests
         Open(GT.VoroodKala)
         Click("btnPrint")
         Dim Shown As New List(Of Object)
+        Dim Heads As New List(Of DataTable)
         For Each Btn In {F.BtnPrintA5, F.BtnPrintA4}
             Dialogs.Handle(Sub(P)
                                Shown.Add(CType(P, FrmPrint).CrvAnbar.ReportSource)
+                               Heads.Add(Shown.Last().DataSource)
                                P.Close()
                            End Sub)
             Btn.PerformClick()
         Next
         Assert.That(Shown.Select(Function(R) R.GetType().Name), [Is].EqualTo({"RptFactorA5", "RptFactor"}))
         For Each Rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument In Shown
-            Assert.That(Rpt.DataSource.Rows(0)("SanadID").ToString, [Is].EqualTo("1"))
+            Assert.That(Heads(Shown.IndexOf(Rpt)).Rows(0)("SanadID").ToString, [Is].EqualTo("1"))
             Dim D = Rpt.Subreports(0).DataSource.Rows
             Assert.That({D.Count.ToString, D(0)("KalaName").ToString, Val(D(0)("Tedad").ToString).ToString}, [Is].EqualTo({"1", "آسپرین", "2"}))
         Next

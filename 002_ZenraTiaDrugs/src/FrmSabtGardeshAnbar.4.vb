@@ -56,6 +56,8 @@ Partial Public Class FrmSabtGardeshAnbar
         Fr.CrvAnbar.ReportSource = Rpt
         Fr.ShowDialog()
         Fr.Dispose()
+        Rpt.Close()
+        Rpt.Dispose()
 
     End Sub
 
