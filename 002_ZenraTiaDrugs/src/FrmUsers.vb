@@ -26,7 +26,8 @@ Public Class FrmUsers
         Dim cmd As New SqlClient.SqlCommand("Select Max(UserID) from TblUsers", con)
         Dim M As Integer = 0
         OpenConnection()
-        M = cmd.ExecuteScalar
+        Dim R As Object = cmd.ExecuteScalar
+        If Not IsDBNull(R) AndAlso R IsNot Nothing Then M = CInt(R)
         txtUserID.Text = M + 1
         Me.txtName.Select()
         Me.AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Add
