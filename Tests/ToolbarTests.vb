@@ -55,6 +55,10 @@ Public Class ToolbarTests
         Dim Bs As New BindingSource()
         Bar.BindingSource = Bs
         Bar.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
+        Dialogs.Answer(DialogResult.OK)
+        Press(Frm, Keys.Enter)
+        Assert.That(Dialogs.Shown, [Is].Empty, "Enter with no records shows no dialog")
+        Dialogs.Reset()
         Bs.DataSource = New List(Of String) From {"a", "b", "c"}
         Assert.That(Ctl(Of Control)(Bar, "NRecCnt").Text, [Is].EqualTo("3"))
         Assert.That(Enabled("Nprev"), [Is].False)

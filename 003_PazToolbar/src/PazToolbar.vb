@@ -611,11 +611,12 @@ Public Class PazToolbar
                     End If
                 ' Enter is caught at form level, so pressing it in any control on the form tries
                 ' to jump to the record number in TxtNrecPos. The valid range is 1 to Count; with
-                ' Count 5, typing 3 sets Position 2. Empty or non-numeric text throws in the
-                ' comparison and lands in the Catch.
+                ' Count 5, typing 3 sets Position 2. With no source, no records or empty text,
+                ' nothing happens. Non-numeric text throws in the comparison and lands in the Catch.
                 Case Keys.Enter
                     Try
-                        If Me.TxtNrecPos.Text > 0 And Me.TxtNrecPos.Text < Me._BindingSource.Count + 1 Then
+                        If Me._BindingSource Is Nothing OrElse Me._BindingSource.Count = 0 OrElse Me.TxtNrecPos.Text = "" Then
+                        ElseIf Me.TxtNrecPos.Text > 0 And Me.TxtNrecPos.Text < Me._BindingSource.Count + 1 Then
                             Me._PosNum = Val(Me.TxtNrecPos.Text)
                             _BindingSource.Position = _PosNum - 1
 
@@ -734,13 +735,13 @@ Public Class PazToolbar
         ' Wheel down (negative Delta) moves to the next record and wheel up to the previous one.
         ' Pending edits are cancelled first.
         If e.Delta < 0 Then
-            If Me.Navigator.Enabled Then
+            If Me.Navigator.Enabled AndAlso Me._BindingSource IsNot Nothing Then
                 Me._BindingSource.CancelEdit()
                 Me._BindingSource.MoveNext()
 
             End If
         Else
-            If Me.Navigator.Enabled Then
+            If Me.Navigator.Enabled AndAlso Me._BindingSource IsNot Nothing Then
                 Me._BindingSource.CancelEdit()
                 Me._BindingSource.MovePrevious()
 
