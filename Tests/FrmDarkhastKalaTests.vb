@@ -130,13 +130,14 @@ Public Class FrmDarkhastKalaTests
         SeedRequest(1)
         Open()
         Dim Rpt As Object = Nothing
+        Dim Dt As DataTable = Nothing
         Dialogs.Handle(Sub(F)
                            Rpt = CType(F, ZenraTiaDrugs.FrmPrint).CrvAnbar.ReportSource
+                           Dt = Rpt.DataSource
                            F.Close()
                        End Sub)
         Click("btnPrint")
         Assert.That(Rpt, [Is].TypeOf(Of ZenraTiaDrugs.RptDarkhastKala))
-        Dim Dt As DataTable = Rpt.DataSource
         Assert.That(Dt.Rows.Cast(Of DataRow)().Select(Function(R) R("SrvName") & "/" & R("TedadDarkhast") & "/" & R("UserTaeed") & "/" & R("Anbar")),
                     [Is].EquivalentTo({"آموکسی سیلین/40/admin/انبار داروخانه", "استامینوفن/20/admin/انبار داروخانه"}))
     End Sub

@@ -214,6 +214,8 @@ Public Class FrmDarkhastKala
         FrmPri.CrvAnbar.ReportSource = Rpt
         FrmPri.ShowDialog()
         FrmPri.Dispose()
+        Rpt.Close()
+        Rpt.Dispose()
 
     End Sub
     ''' <summary>
