@@ -84,6 +84,12 @@ Public Class FrmDarkhastKalaTests
         Frm.Dgv.CurrentCell = Frm.Dgv.Rows(1).Cells("TedadTaeed")
         Click("btnOk")
         Assert.That(Lines(), [Is].EqualTo("10001/40/35 10002/25/25"))
+        Click("btnEdit")
+        AddLine(10001, "7")
+        Click("btnCancel")
+        Click("btnEdit")
+        Click("btnOk")
+        Assert.That(Lines(), [Is].EqualTo("10001/40/35 10002/25/25"), "cancel drops the changed line")
     End Sub
 
     <Test>

@@ -183,6 +183,13 @@ Public Class FrmSabtGardeshAnbarTests
         Assert.That(D.Count, [Is].EqualTo(1))
         Assert.That(D(0).ItemArray.Select(Function(V) Val(V.ToString)), [Is].EqualTo({1, 5, 500}))
         Assert.That(Val(Db.Sql("Select FactorSum From TblAnbarGardeshHeader").Rows(0)(0).ToString), [Is].EqualTo(500))
+        Click("btnEdit")
+        Line(1, 9, 100)
+        Click("btnCancel")
+        Assert.That({Val(Lines().Rows(0)("Tedad").ToString), Val(F.txtFactorSum.Text)}, [Is].EqualTo({5, 500}), "cancel drops the changed line")
+        Click("btnEdit")
+        Click("btnOk")
+        Assert.That(Val(Db.Sql("Select Tedad From TblAnbarGardeshDetails").Rows(0)(0).ToString), [Is].EqualTo(5))
     End Sub
 
     <Test>

@@ -126,6 +126,8 @@ Public Class FrmDarkhastKala
 
     Private Sub AliToolbar1_BtnCancel_Click() Handles AliToolbar1.BtnCancel_Click
         BindDarkhast.CancelEdit()
+        ' The request is read again from the database, so lines not yet saved are dropped.
+        txtDarkhastId_TextChanged(txtDarkhastId, EventArgs.Empty)
         AliToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
     End Sub
 

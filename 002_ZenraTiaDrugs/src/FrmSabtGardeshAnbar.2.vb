@@ -31,9 +31,10 @@ Partial Public Class FrmSabtGardeshAnbar
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
-        ' This discards pending edits to the current header row only. Detail rows in
-        ' DtGardeshDetails are left as they are.
+        ' The voucher is then read again from the database, so edits to its header fields and
+        ' lines are dropped.
         TblAnbarGardeshHeaderBindingSource.CancelEdit()
+        txtSanadID_TextChanged(txtSanadID, EventArgs.Empty)
         TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
         DgvDetails.ReadOnly = True
         PanelSabt.Enabled = True
