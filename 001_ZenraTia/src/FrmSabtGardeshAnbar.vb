@@ -479,10 +479,10 @@ Public Class FrmSabtGardeshAnbar
                 If Filter = "" Then
                     ' FactorDate is compared as text, so the order follows dates only when all
                     ' dates share one fixed-width, year-first format. The entered date itself is
-                    ' excluded.
-                    Filter = "FactorDate>'" & Me.txtFactorDateSearch.Text & "'"
+                    ' included.
+                    Filter = "FactorDate>='" & Me.txtFactorDateSearch.Text & "'"
                 Else
-                    Filter = Filter & " And FactorDate>'" & Me.txtFactorDateSearch.Text & "'"
+                    Filter = Filter & " And FactorDate>='" & Me.txtFactorDateSearch.Text & "'"
                 End If
             End If
             If Me.CmbCustomerSearch.SelectedValue <> 0 Then
@@ -599,9 +599,9 @@ Public Class FrmSabtGardeshAnbar
                 Exit Sub
             End If
             ' The average price is the total received value divided by the total received units,
-            ' using integer division. For example, 10000 over 3 units gives 3333, and a 20 percent
+            ' rounded to a whole number. For example, 10000 over 3 units gives 3333, and a 20 percent
             ' markup gives round(3333 + 666.6) = 4000.
-            GheymatKol = Math.Abs(Math.Round(CType(Convert.ToInt64(GheymatKol) \ Convert.ToInt64(Tedad), Decimal), 0))
+            GheymatKol = Math.Abs(Math.Round(GheymatKol / Tedad, 0))
             If PercentAddForSale <> 0 Then
                 Me.txtGheymatVahed.Text = Math.Round(GheymatKol + (GheymatKol * PercentAddForSale / 100), 0)
             Else
