@@ -74,6 +74,18 @@ Public Class FrmReport
         TaRpt.SelectCommand.Parameters.AddWithValue("@DateSabtSt", txtDateSabtSt.Text)
         TaRpt.SelectCommand.Parameters.AddWithValue("@DateSabtEnd", txtDateSabtEnd.Text)
     End Sub
+    ''' <summary>
+    ''' Takes the current report off the viewer and closes it, so its report engine job is freed.
+    ''' </summary>
+    Private Sub ReleaseReport()
+        Dim OldRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = _
+            TryCast(CrvAnbar.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        CrvAnbar.ReportSource = Nothing
+        If OldRpt IsNot Nothing Then
+            OldRpt.Close()
+            OldRpt.Dispose()
+        End If
+    End Sub
     Private Sub SetWhereString()
         WhereStr = ""
         FarsiStr = ""
@@ -134,7 +146,7 @@ Public Class FrmReport
         ' DtRpt is shared by every report and Fill appends rows, so it is emptied first. The
         ' viewer is detached before the new report is bound.
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlDataAdapter(" SELECT      Anbar, KalaName, Sum(Tedad) As Movjoodi " &
                                     " FROM         (SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad, UserID " &
                                     "                         FROM         dbo.ViewAnbarAsnadKhorooji " &
@@ -161,7 +173,7 @@ BtnRptAsnadVorood.Click, BtnRptAsnadKhorooj.Click, BtnRptGardeshAnbar.Click
         SetWhereString()
 
         Dim GardeshTypeStr As String = ""
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         If sender.name = "BtnRptAsnadVorood" Then
             If WhereStr = "" Then
                 WhereStr = "GardeshType=1"
@@ -223,7 +235,7 @@ BtnRptAsnadVorood.Click, BtnRptAsnadKhorooj.Click, BtnRptGardeshAnbar.Click
         End If
 
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlDataAdapter(" SELECT      Anbar, KalaName, Sum(Tedad) As Movjoodi " &
                                    " FROM         (SELECT     FactorDate, AnbarID, Anbar,KalaID, KalaName, Tedad, UserID " &
                                    "                         FROM         dbo.ViewAnbarAsnadKhorooji " &
@@ -257,7 +269,7 @@ BtnRptAsnadVorood.Click, BtnRptAsnadKhorooj.Click, BtnRptGardeshAnbar.Click
         End If
 
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlDataAdapter("SELECT     SUM(dbo.ViewAnbarGardesh.Tedad) AS Movjoodi, dbo.ViewAnbarGardesh.KalaId, dbo.ViewAnbarGardesh.KalaName " &
                                     " FROM         dbo.ViewAnbarGardesh " & IIf(WhereStr <> "", " Where " + WhereStr, "") &
                                     " GROUP BY dbo.ViewAnbarGardesh.KalaId, dbo.ViewAnbarGardesh.KalaName Order By dbo.ViewAnbarGardesh.KalaName ", AnbarGlobalConnection.Con)
@@ -282,7 +294,7 @@ BtnRptAsnadVorood.Click, BtnRptAsnadKhorooj.Click, BtnRptGardeshAnbar.Click
 
 
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
 
 
         TaRpt = New SqlDataAdapter("SELECT     dbo.ViewAnbarGardesh.FactorDate, dbo.ViewAnbarGardesh.FactorNo, dbo.ViewAnbarGardesh.GardeshType, dbo.ViewAnbarGardesh.Tedad, " & _
@@ -321,7 +333,7 @@ BtnRptAsnadVorood.Click, BtnRptAsnadKhorooj.Click, BtnRptGardeshAnbar.Click
         End If
 
         DtRpt.Clear()
-        CrvAnbar.ReportSource = Nothing
+        ReleaseReport()
         TaRpt = New SqlDataAdapter(" select sum(AlarmTedad) as AlarmTedad,sum(Movjoodi) As Movjoodi,KalaId,KalaName from ( " &
             " select AlarmTedad,0 as Movjoodi,srvid as KalaId,SrvName as KalaName From tblservices where sectionid in (select secid from tblsection where anbarsec='true') " &
             " union all " &
