@@ -1,4 +1,0 @@
-Partial Class FrmSabtGardeshAnbar
-    Inherits System.Windows.Forms.Form
-
-End Class
