@@ -208,7 +208,7 @@ Public Class FrmSrvDrugs
     End Sub
     Private Sub AliToolbar1_BtnCancel_Click() Handles AliToolbar1.BtnCancel_Click
         TblServicesBind.CancelEdit()
-        AliToolbar1.ToolbarMode = 0
+        AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
         _ModeAddTaerefe = False
     End Sub
     ''' <summary>
@@ -238,7 +238,7 @@ Public Class FrmSrvDrugs
     End Sub
     Private Sub AliToolbar1_BtnEdit_Click() Handles AliToolbar1.BtnEdit_Click
         If TblServicesBind.Count > 0 Then
-            AliToolbar1.ToolbarMode = 1
+            AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Edit
             tbSrvId.Select()
         End If
     End Sub
@@ -291,7 +291,7 @@ Public Class FrmSrvDrugs
 
             SaveSrv()
             TblServicesBind.CancelEdit()
-            AliToolbar1.ToolbarMode = 0
+            AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
             txtSearchSrvId.Select()
         Catch ex As Exception
             ' Errors are told apart only by their message text. The duplicate-key case is tested
@@ -299,7 +299,7 @@ Public Class FrmSrvDrugs
             ' SrvID-unique and similar-name cases exit early and keep the user in Add or Edit mode
             ' to correct the value.
             If ex.Message.Contains("Cannot insert duplicate key in object") Then
-                AliToolbar1.ToolbarMode = 0
+                AliToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
             ElseIf ex.Message.Contains("SrvID") And ex.Message.Contains("unique") Then
 
                 MsgBox("کد سرويس تکراری می باشد", MsgBoxStyle.OkOnly, "خطا")
