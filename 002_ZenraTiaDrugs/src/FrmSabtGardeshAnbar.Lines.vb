@@ -155,11 +155,11 @@ Partial Public Class FrmSabtGardeshAnbar
                 txtGheymatVahed.Text = Math.Round(GheymatKol, 0)
             End If
         Else
-            Dim FakeVar As Integer
+            Dim LastSanadID As Integer
             ' Without average pricing, the unit price is taken from the document with the highest
             ' SanadID that holds this drug.
-            Bdal.DMax("ViewAnbarGardesh", "SanadID", FakeVar, 0, " KalaId=" & Val(CmbKala.SelectedValue))
-            Bdal.DLookField("ViewAnbarGardesh", "GheymatVahed", txtGheymatVahed.Text, 0, " SanadId=" & FakeVar & " And KalaId=" & Val(CmbKala.SelectedValue))
+            Bdal.DMax("ViewAnbarGardesh", "SanadID", LastSanadID, 0, " KalaId=" & Val(CmbKala.SelectedValue))
+            Bdal.DLookField("ViewAnbarGardesh", "GheymatVahed", txtGheymatVahed.Text, 0, " SanadId=" & LastSanadID & " And KalaId=" & Val(CmbKala.SelectedValue))
         End If
     End Sub
 
