@@ -6,7 +6,7 @@ Public Class Cls_CheckBox2String
     ''' </summary>
     Public Function GetCheckBoxString(ByRef Container As Forms.Panel) As String
 
-        Dim chkbx As New Forms.CheckBox
+        Dim chkbx As Forms.CheckBox
         Dim str As String = ""
         Dim i As Integer
 
@@ -28,7 +28,7 @@ Public Class Cls_CheckBox2String
             Exit Sub
 
         End If
-        Dim chkbx As New Forms.CheckBox
+        Dim chkbx As Forms.CheckBox
         Dim i As Integer, j As Integer = 0
 
         For i = 0 To Container.Controls.Count - 1
@@ -51,7 +51,7 @@ Public Class Cls_CheckBox2String
     ''' </summary>
     Public Sub SetCheckedWithStrForChart(ByRef Container As Forms.Panel, ByVal StrChecked As String)
 
-        Dim chkbx As New Forms.CheckBox
+        Dim chkbx As Forms.CheckBox
         Dim i As Integer, j As Integer = 0
 
         For i = 0 To Container.Controls.Count - 1

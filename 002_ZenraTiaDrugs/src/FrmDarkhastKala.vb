@@ -182,8 +182,7 @@ Public Class FrmDarkhastKala
             Exit Sub
         End If
         Dim DT As New DataTable
-        Dim Dt1 As New DataTable
-        Dim Ta As New SqlClient.SqlDataAdapter
+        Dim Ta As SqlClient.SqlDataAdapter
         Ta = New SqlDataAdapter("SELECT     dbo.TblAnbarDarkhastHeader.DarkhastId, dbo.TblAnbarDarkhastHeader.Datedarkhast, dbo.TblUsers.UserName, dbo.TblAnbarDarkhastHeader.DateTaeed, TblUsers_1.UserName AS UserTaeed, " _
             & "                     dbo.TblSection.SecName AS Anbar, dbo.TblAnbarDarkhastDetails.KalaId, dbo.TblServices.SrvName, dbo.TblAnbarCustomer.CustomerName AS builderFactory, " _
             & "                     dbo.TblAnbarDarkhastDetails.TedadDarkhast, dbo.TblAnbarDarkhastDetails.TedadTaeed, dbo.TblAnbarInfoBasic.[Desc] AS Unit FROM         dbo.TblAnbarDarkhastHeader INNER JOIN " _
@@ -197,7 +196,7 @@ Public Class FrmDarkhastKala
             & "Where dbo.TblAnbarDarkhastHeader.DarkhastID=" & Val(txtDarkhastId.Text), con)
         Ta.Fill(DT)
         ' Declared as Object, so SetDataSource and SetParameterValue are bound at run time.
-        Dim Rpt As New Object
+        Dim Rpt As Object
         Rpt = New RptDarkhastKala
         Rpt.SetDataSource(DT)
         Dim MkzName As String

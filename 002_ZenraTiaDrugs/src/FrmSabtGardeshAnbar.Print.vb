@@ -10,7 +10,7 @@ Partial Public Class FrmSabtGardeshAnbar
         Dim dtA As New DataTable
         Dim dtB As New DataTable
         Dim Fr As FrmPrint
-        Dim Adapter As New SqlClient.SqlDataAdapter
+        Dim Adapter As SqlClient.SqlDataAdapter
         Dim Rpt
         ' Val turns non-numeric text into 0, so both queries then look up document 0 instead of
         ' failing.
@@ -26,8 +26,6 @@ Partial Public Class FrmSabtGardeshAnbar
                                                "                   dbo.TblAnbarKala ON dbo.TblAnbarGardeshDetails.KalaId = dbo.TblAnbarKala.KalaId  " & _
                                                " Where dbo.TblAnbarGardeshDetails.SanadID=" & Val(txtSanadID.Text), AnbarGlobalConnection.con)
         Adapter.Fill(dtB)
-
-        Rpt = New Object
 
         ' The price-less layout wins over the A5 button.
         If WithOutPrice Then
