@@ -25,7 +25,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             ParameterValues(name) = value
         End Sub
 
-        ''' <summary>Lets go of the table and parameter values; the viewer shows nothing of it after this.</summary>
+        ''' <summary>Lets go of the table and parameter values it was given, as a closed report frees its data.</summary>
         Public Sub Close()
             _DataSource = Nothing
             ParameterValues.Clear()
