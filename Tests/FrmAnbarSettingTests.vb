@@ -30,4 +30,16 @@ Public Class FrmAnbarSettingTests
         Assert.That(Row.ItemArray, [Is].EqualTo({"انبار دارو", "021-1234", 12, True, True, False}))
         Assert.That(Frm.IsDisposed, [Is].True)
     End Sub
+
+    <Test>
+    Public Sub CancelShowsTheStoredSettingsAndTheNextOkKeepsThem()
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
+        Frm.txtAnbarName.Text = "انبار دارو"
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnCancel").PerformClick()
+        Assert.That(Frm.txtAnbarName.Text, [Is].EqualTo("انبار مرکزی"))
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
+        Frm.txtAnbarTel.Text = "021-1234"
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk").PerformClick()
+        Assert.That(Db.Sql("SELECT AnbarName, AnbarTel FROM TblAnbarSettings").Rows(0).ItemArray, [Is].EqualTo({"انبار مرکزی", "021-1234"}))
+    End Sub
 End Class

@@ -29,6 +29,18 @@ Public Class FrmCustomersTests
     End Sub
 
     <Test>
+    Public Sub CancelDropsTheGridsChangesBeforeTheNextOk()
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
+        GridInput.TypeIn(Frm.DgvCustomers, "CustTel", "021-555", 0)
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnCancel").PerformClick()
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
+        GridInput.AddRow(Frm.DgvCustomers, "CustomerName", "Pars Darou")
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk").PerformClick()
+        Dim Rows = Db.Sql("SELECT CustomerName, CustTel FROM TblAnbarCustomer ORDER BY CustomerId").Rows
+        Assert.That(Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), [Is].EqualTo({"Darou Pakhsh|", "Pars Darou|"}))
+    End Sub
+
+    <Test>
     Public Sub ChangeInTheCurrentRowThenAClickOnOkSaves()
         Dim Ok = Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk")
         Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()

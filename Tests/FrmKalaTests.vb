@@ -32,4 +32,19 @@ Public Class FrmKalaTests
         Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk").PerformClick()
         Assert.That(Db.Sql("Select AlarmTedad, PercentAddForSale From TblServices Where SrvID=10001").Rows(0).ItemArray, [Is].EqualTo({15, 12.5}))
     End Sub
+
+    <Test>
+    Public Sub CancelDropsTheGridsChangesBeforeTheNextOk()
+        Frm = New ZenraTiaDrugs.FrmKala()
+        Frm.Show()
+        Dim Row = Frm.DgvKala.Rows.Cast(Of DataGridViewRow)().First(Function(R) R.Cells("KalaID").Value = 10001)
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
+        Row.Cells("AlarmTedad").Value = 99
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnCancel").PerformClick()
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnEdit").PerformClick()
+        Row.Cells("PercentAddForSale").Value = 7
+        Ctl(Of Button)(Frm.TorlaliaToolbar1, "btnOk").PerformClick()
+        Assert.That(Db.Sql("Select AlarmTedad, PercentAddForSale From TblServices Where SrvID=10001").Rows(0).ItemArray, [Is].EqualTo({10, 7}))
+    End Sub
+
 End Class

@@ -27,6 +27,8 @@ Public Class FrmAnbarSetting
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
+        ' The stored settings are shown again, so the next OK doesn't write the cancelled ones.
+        FrmAnbarSetting_Load(Me, EventArgs.Empty)
         TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
     End Sub
 

@@ -16,6 +16,7 @@ Public Class FrmCustomers
     End Sub
 
     Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
+        DtCustomers.RejectChanges()
         TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
     End Sub
 

@@ -62,6 +62,7 @@ Public Class FrmKala
   End Sub
 
   Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
+    DtKala.RejectChanges()
     TorlaliaToolbar1.ToolbarMode = TorlaliaToolbar.Mode.Move
   End Sub
 
