@@ -47,4 +47,15 @@ Public Class FrmKalaTests
         Assert.That(Db.Sql("Select AlarmTedad, PercentAddForSale From TblServices Where SrvID=10001").Rows(0).ItemArray, [Is].EqualTo({10, 7}))
     End Sub
 
+    <Test>
+    Public Sub SearchByNameTakesBracketsAsText()
+        Frm = New ZenraTiaDrugs.FrmKala()
+        Frm.Show()
+        Frm.txtKalaNameSearch.Text = "سرم"
+        Frm.BtnSearchKala.PerformClick()
+        Assert.That(Frm.DgvKala.Rows.Count, [Is].EqualTo(1))
+        Frm.txtKalaNameSearch.Text = "[سرم"
+        Frm.BtnSearchKala.PerformClick()
+        Assert.That(Frm.DgvKala.Rows.Count, [Is].EqualTo(0))
+    End Sub
 End Class

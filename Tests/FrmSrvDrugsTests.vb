@@ -97,6 +97,7 @@ Public Class FrmSrvDrugsTests
         Frm.txtSrvPazCode.Text = "B400"
         Click("btnOk")
         Assert.That(Drug(6).Rows(0).ItemArray, [Is].EqualTo({"B400", "Brufen 400", 1}))
+        Assert.That(Db.Sql("SELECT AlarmTedad FROM TblServices WHERE SrvID = 6").Rows(0)(0), [Is].EqualTo(0), "the blank alarm box as SaveSrv wrote it, not again from the data set")
     End Sub
 
     <Test>
@@ -133,6 +134,8 @@ Public Class FrmSrvDrugsTests
         Frm.txtSearchSrvName.Text = "Amox"
         Assert.That(Frm.TblServicesBind.Count, [Is].EqualTo(1))
         Assert.That(Frm.tbSrvId.Text, [Is].EqualTo("10004"))
+        Frm.txtSearchSrvName.Text = "[5"
+        Assert.That(Frm.TblServicesBind.Count, [Is].EqualTo(0))
         Frm.txtSearchSrvName.Text = ""
         SearchCode(6)
         Assert.That(Frm.tbSrvName.Text, [Is].EqualTo("Brufen"))

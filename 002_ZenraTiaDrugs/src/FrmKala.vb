@@ -131,8 +131,9 @@ Public Class FrmKala
     If txtKalaNameSearch.Text = "" Then
       DtKala.DefaultView.RowFilter = ""
     Else
-      ' Doubling quotes keeps a name containing an apostrophe from breaking the filter expression.
-      DtKala.DefaultView.RowFilter = " KalaName Like '%" & txtKalaNameSearch.Text.Replace("'", "''") & "%'"
+      ' Doubling quotes keeps a name containing an apostrophe from breaking the filter expression,
+      ' and brackets keep [, ], * and % as plain characters.
+      DtKala.DefaultView.RowFilter = " KalaName Like '%" & System.Text.RegularExpressions.Regex.Replace(txtKalaNameSearch.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
     End If
 
   End Sub

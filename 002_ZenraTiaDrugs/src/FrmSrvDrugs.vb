@@ -258,6 +258,8 @@ Public Class FrmSrvDrugs
                     tbSrvName.Text, txtShortSrvName.Text, txtBarCode.Text, Val(cmbSectionId.SelectedValue), ChkMojoodi.Checked, _
                     CHBDeleteSrv.Checked, txtNacionalCode.Text, ChkDrugIsTarkibi.Checked, _
                     ChkDrugIsHospitaly.Checked, Val(CmbDrugUnitShomareshID.SelectedValue), Val(CmbDrugTypeCategoryID.SelectedValue), Val(txtAlarmTedad.Text), Val(txtPercentAddForSale.Text), Val(txtTedadDarkhasti.Text))
+                ' The row is written, so a later Update of the data set doesn't insert it again.
+                CType(TblServicesBind.Current, DataRowView).Row.AcceptChanges()
 
             Else
                 ' SrvID is passed last, as the key of the row to change, so this call never
@@ -266,7 +268,9 @@ Public Class FrmSrvDrugs
                         CHBDeleteSrv.Checked, txtNacionalCode.Text, ChkDrugIsTarkibi.Checked, _
                     ChkDrugIsHospitaly.Checked, Val(CmbDrugUnitShomareshID.SelectedValue), Val(CmbDrugTypeCategoryID.SelectedValue), _
                     Val(txtAlarmTedad.Text), Val(txtPercentAddForSale.Text), Val(txtTedadDarkhasti.Text), Val(tbSrvId.Text))
-                ' Sends any remaining pending changes in the data set to the database.
+                CType(TblServicesBind.Current, DataRowView).Row.AcceptChanges()
+                ' Sends any remaining pending changes in the data set to the database; the row just
+                ' written is no longer among them.
                 Me.TblServicesTA.Update(Me.DS_Services.TblServices)
 
             End If
@@ -502,9 +506,9 @@ Public Class FrmSrvDrugs
     End Sub
 
     Private Sub txtSearchSrvName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSearchSrvName.TextChanged
-        ' Doubling quotes keeps an apostrophe from breaking the filter expression. This assignment
-        ' replaces any section filter.
-        TblServicesBind.Filter = "SrvName like '%" & Replace(txtSearchSrvName.Text, "'", "''") & "%'"
+        ' Doubling quotes keeps an apostrophe from breaking the filter expression, and brackets keep
+        ' [, ], * and % as plain characters. This assignment replaces any section filter.
+        TblServicesBind.Filter = "SrvName like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(txtSearchSrvName.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
     End Sub
 
     Private Sub btnOpenSetSrvSecs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOpenSetSrvSecs.Click
