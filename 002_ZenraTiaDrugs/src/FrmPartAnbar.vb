@@ -9,6 +9,11 @@ Public Class FrmPartAnbar
         MonoGrid.BlankNewRow(DgvPartAnbar, TaPartAnbar)
     End Sub
 
+    Private Sub TorlaliaToolbar1_BtnCancel_Click() Handles TorlaliaToolbar1.BtnCancel_Click
+        DtPartAnbar.RejectChanges()
+        TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Move
+    End Sub
+
     Private Sub TorlaliaToolbar1_BtnEdit_Click() Handles TorlaliaToolbar1.BtnEdit_Click
         TorlaliaToolbar1.ToolbarMode = BaseComponent.TorlaliaToolbar.Mode.Edit
     End Sub
